@@ -1,0 +1,4 @@
+Partial Class FrmCMU
+    Inherits System.Windows.Forms.Form
+
+End Class

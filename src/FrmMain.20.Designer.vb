@@ -1,0 +1,887 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart25()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmMain))
+        Me.txtBiuIO1_14.Size = New System.Drawing.Size(70, 17)
+        Me.txtBiuIO1_14.TabIndex = 132
+        Me.txtBiuIO1_14.Text = "Pre 1 Detect"
+        Me.txtBiuIO1_13.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtBiuIO1_13.Location = New System.Drawing.Point(5, 72)
+        Me.txtBiuIO1_13.MaxLength = 10
+        Me.txtBiuIO1_13.Multiline = True
+        Me.txtBiuIO1_13.Name = "txtBiuIO1_13"
+        Me.txtBiuIO1_13.Size = New System.Drawing.Size(70, 17)
+        Me.txtBiuIO1_13.TabIndex = 131
+        Me.txtBiuIO1_13.Text = "Pre 2 Status"
+        Me.chkBiuIO1_12.AutoSize = True
+        Me.chkBiuIO1_12.Location = New System.Drawing.Point(80, 55)
+        Me.chkBiuIO1_12.MinimumSize = New System.Drawing.Size(52, 17)
+        Me.chkBiuIO1_12.Name = "chkBiuIO1_12"
+        Me.chkBiuIO1_12.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkBiuIO1_12.Size = New System.Drawing.Size(52, 17)
+        Me.chkBiuIO1_12.TabIndex = 130
+        Me.chkBiuIO1_12.Text = "IO 12"
+        Me.chkBiuIO1_12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkBiuIO1_12.UseVisualStyleBackColor = True
+        Me.chkBiuIO1_11.AutoSize = True
+        Me.chkBiuIO1_11.Location = New System.Drawing.Point(80, 36)
+        Me.chkBiuIO1_11.MinimumSize = New System.Drawing.Size(52, 17)
+        Me.chkBiuIO1_11.Name = "chkBiuIO1_11"
+        Me.chkBiuIO1_11.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkBiuIO1_11.Size = New System.Drawing.Size(52, 17)
+        Me.chkBiuIO1_11.TabIndex = 129
+        Me.chkBiuIO1_11.Text = "IO 11"
+        Me.chkBiuIO1_11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkBiuIO1_11.UseVisualStyleBackColor = True
+        Me.txtBiuIO1_12.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtBiuIO1_12.Location = New System.Drawing.Point(5, 53)
+        Me.txtBiuIO1_12.MaxLength = 10
+        Me.txtBiuIO1_12.Multiline = True
+        Me.txtBiuIO1_12.Name = "txtBiuIO1_12"
+        Me.txtBiuIO1_12.Size = New System.Drawing.Size(70, 17)
+        Me.txtBiuIO1_12.TabIndex = 128
+        Me.txtBiuIO1_12.Text = "Pre 1 Status"
+        Me.txtBiuIO1_11.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtBiuIO1_11.Location = New System.Drawing.Point(5, 34)
+        Me.txtBiuIO1_11.MaxLength = 10
+        Me.txtBiuIO1_11.Multiline = True
+        Me.txtBiuIO1_11.Name = "txtBiuIO1_11"
+        Me.txtBiuIO1_11.Size = New System.Drawing.Size(70, 17)
+        Me.txtBiuIO1_11.TabIndex = 127
+        Me.txtBiuIO1_11.Text = "TBC Aux 2"
+        Me.chkBiuIO1_10.AutoSize = True
+        Me.chkBiuIO1_10.Location = New System.Drawing.Point(80, 17)
+        Me.chkBiuIO1_10.MinimumSize = New System.Drawing.Size(52, 17)
+        Me.chkBiuIO1_10.Name = "chkBiuIO1_10"
+        Me.chkBiuIO1_10.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkBiuIO1_10.Size = New System.Drawing.Size(52, 17)
+        Me.chkBiuIO1_10.TabIndex = 126
+        Me.chkBiuIO1_10.Text = "IO 10"
+        Me.chkBiuIO1_10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkBiuIO1_10.UseVisualStyleBackColor = True
+        Me.txtBiuIO1_10.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtBiuIO1_10.Location = New System.Drawing.Point(5, 15)
+        Me.txtBiuIO1_10.MaxLength = 10
+        Me.txtBiuIO1_10.Multiline = True
+        Me.txtBiuIO1_10.Name = "txtBiuIO1_10"
+        Me.txtBiuIO1_10.Size = New System.Drawing.Size(70, 17)
+        Me.txtBiuIO1_10.TabIndex = 125
+        Me.txtBiuIO1_10.Text = "TBC Aux 1"
+        Me.ShapeContainer150.Location = New System.Drawing.Point(3, 16)
+        Me.ShapeContainer150.Margin = New System.Windows.Forms.Padding(0)
+        Me.ShapeContainer150.Name = "ShapeContainer150"
+        Me.ShapeContainer150.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me.shpBiuI1_8, Me.shpBiuI1_7, Me.shpBiuI1_6, Me.shpBiuI1_4, Me.shpBiuI1_3, Me.shpBiuI1_2, Me.shpBiuI1_1, Me.shpBiuIO1_23, Me.shpBiuIO1_22, Me.shpBiuIO1_21, Me.shpBiuIO1_20, Me.shpBiuI1_5, Me.shpBiuIO1_24, Me.shpBiuIO1_19, Me.shpBiuIO1_16, Me.shpBiuIO1_18, Me.shpBiuIO1_17, Me.shpBiuIO1_14, Me.shpBiuIO1_13, Me.shpBiuIO1_12, Me.shpBiuIO1_11, Me.shpBiuIO1_10, Me.shpBiuIO1_15})
+        Me.ShapeContainer150.Size = New System.Drawing.Size(793, 99)
+        Me.ShapeContainer150.TabIndex = 137
+        Me.ShapeContainer150.TabStop = False
+        Me.shpBiuI1_8.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuI1_8.Location = New System.Drawing.Point(775, 58)
+        Me.shpBiuI1_8.Name = "shpBiuI1_8"
+        Me.shpBiuI1_8.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuI1_7.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuI1_7.Location = New System.Drawing.Point(774, 39)
+        Me.shpBiuI1_7.Name = "shpBiuI1_7"
+        Me.shpBiuI1_7.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuI1_6.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuI1_6.Location = New System.Drawing.Point(776, 18)
+        Me.shpBiuI1_6.Name = "shpBiuI1_6"
+        Me.shpBiuI1_6.Size = New System.Drawing.Size(14, 15)
+        Me.shpBiuI1_4.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuI1_4.Location = New System.Drawing.Point(615, 76)
+        Me.shpBiuI1_4.Name = "shpBiuI1_4"
+        Me.shpBiuI1_4.Size = New System.Drawing.Size(16, 15)
+        Me.shpBiuI1_3.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuI1_3.Location = New System.Drawing.Point(615, 57)
+        Me.shpBiuI1_3.Name = "shpBiuI1_3"
+        Me.shpBiuI1_3.Size = New System.Drawing.Size(16, 15)
+        Me.shpBiuI1_2.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuI1_2.Location = New System.Drawing.Point(615, 38)
+        Me.shpBiuI1_2.Name = "shpBiuI1_2"
+        Me.shpBiuI1_2.Size = New System.Drawing.Size(16, 15)
+        Me.shpBiuI1_1.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuI1_1.Location = New System.Drawing.Point(615, 19)
+        Me.shpBiuI1_1.Name = "shpBiuI1_1"
+        Me.shpBiuI1_1.Size = New System.Drawing.Size(16, 15)
+        Me.shpBiuIO1_23.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_23.Location = New System.Drawing.Point(455, 76)
+        Me.shpBiuIO1_23.Name = "shpBiuIO1_23"
+        Me.shpBiuIO1_23.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_22.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_22.Location = New System.Drawing.Point(455, 57)
+        Me.shpBiuIO1_22.Name = "shpBiuIO1_22"
+        Me.shpBiuIO1_22.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_21.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_21.Location = New System.Drawing.Point(455, 38)
+        Me.shpBiuIO1_21.Name = "shpBiuIO1_21"
+        Me.shpBiuIO1_21.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_20.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_20.Location = New System.Drawing.Point(455, 19)
+        Me.shpBiuIO1_20.Name = "shpBiuIO1_20"
+        Me.shpBiuIO1_20.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuI1_5.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuI1_5.Location = New System.Drawing.Point(775, 0)
+        Me.shpBiuI1_5.Name = "shpBiuI1_5"
+        Me.shpBiuI1_5.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_24.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_24.Location = New System.Drawing.Point(615, 0)
+        Me.shpBiuIO1_24.Name = "shpBiuIO1_24"
+        Me.shpBiuIO1_24.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_19.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_19.Location = New System.Drawing.Point(455, 0)
+        Me.shpBiuIO1_19.Name = "shpBiuIO1_19"
+        Me.shpBiuIO1_19.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_16.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_16.Location = New System.Drawing.Point(295, 38)
+        Me.shpBiuIO1_16.Name = "shpBiuIO1_16"
+        Me.shpBiuIO1_16.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_18.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_18.Location = New System.Drawing.Point(295, 76)
+        Me.shpBiuIO1_18.Name = "shpBiuIO1_18"
+        Me.shpBiuIO1_18.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_17.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_17.Location = New System.Drawing.Point(295, 57)
+        Me.shpBiuIO1_17.Name = "shpBiuIO1_17"
+        Me.shpBiuIO1_17.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_14.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_14.Location = New System.Drawing.Point(295, 0)
+        Me.shpBiuIO1_14.Name = "shpBiuIO1_14"
+        Me.shpBiuIO1_14.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_13.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_13.Location = New System.Drawing.Point(135, 57)
+        Me.shpBiuIO1_13.Name = "shpBiuIO1_13"
+        Me.shpBiuIO1_13.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_12.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_12.Location = New System.Drawing.Point(135, 38)
+        Me.shpBiuIO1_12.Name = "shpBiuIO1_12"
+        Me.shpBiuIO1_12.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_11.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_11.Location = New System.Drawing.Point(135, 19)
+        Me.shpBiuIO1_11.Name = "shpBiuIO1_11"
+        Me.shpBiuIO1_11.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_10.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_10.Location = New System.Drawing.Point(135, 0)
+        Me.shpBiuIO1_10.Name = "shpBiuIO1_10"
+        Me.shpBiuIO1_10.Size = New System.Drawing.Size(15, 15)
+        Me.shpBiuIO1_15.FillColor = System.Drawing.Color.Blue
+        Me.shpBiuIO1_15.Location = New System.Drawing.Point(295, 19)
+        Me.shpBiuIO1_15.Name = "shpBiuIO1_15"
+        Me.shpBiuIO1_15.Size = New System.Drawing.Size(15, 15)
+        Me.grpTfChann7.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.grpTfChann7.ContextMenuStrip = Me.ContextMenuStripSignals
+        Me.grpTfChann7.Controls.Add(Me.lblTfG7)
+        Me.grpTfChann7.Controls.Add(Me.lblTfY7)
+        Me.grpTfChann7.Controls.Add(Me.lblTfR7)
+        Me.grpTfChann7.Controls.Add(Me.picTfSignalOffR7)
+        Me.grpTfChann7.Controls.Add(Me.picTfSignalOffY7)
+        Me.grpTfChann7.Controls.Add(Me.chkTfGrn7)
+        Me.grpTfChann7.Controls.Add(Me.picTfSignalOffG7)
+        Me.grpTfChann7.Controls.Add(Me.chkTfYel7)
+        Me.grpTfChann7.Controls.Add(Me.picTfSignalOnG7)
+        Me.grpTfChann7.Controls.Add(Me.chkTfRed7)
+        Me.grpTfChann7.Controls.Add(Me.picTfSignalOnY7)
+        Me.grpTfChann7.Controls.Add(Me.picTfSignalOnR7)
+        Me.grpTfChann7.Controls.Add(Me.txtTfCh7)
+        Me.grpTfChann7.Location = New System.Drawing.Point(617, 20)
+        Me.grpTfChann7.Name = "grpTfChann7"
+        Me.grpTfChann7.Size = New System.Drawing.Size(90, 110)
+        Me.grpTfChann7.TabIndex = 50
+        Me.grpTfChann7.TabStop = False
+        Me.grpTfChann7.Text = "Channel 7"
+        Me.lblTfG7.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.lblTfG7.AutoSize = True
+        Me.lblTfG7.Location = New System.Drawing.Point(5, 89)
+        Me.lblTfG7.Name = "lblTfG7"
+        Me.lblTfG7.Size = New System.Drawing.Size(27, 13)
+        Me.lblTfG7.TabIndex = 43
+        Me.lblTfG7.Text = "IO 6"
+        Me.lblTfY7.AutoSize = True
+        Me.lblTfY7.Location = New System.Drawing.Point(5, 66)
+        Me.lblTfY7.Name = "lblTfY7"
+        Me.lblTfY7.Size = New System.Drawing.Size(27, 13)
+        Me.lblTfY7.TabIndex = 42
+        Me.lblTfY7.Text = "IO 5"
+        Me.lblTfR7.AutoSize = True
+        Me.lblTfR7.Location = New System.Drawing.Point(5, 43)
+        Me.lblTfR7.Name = "lblTfR7"
+        Me.lblTfR7.Size = New System.Drawing.Size(27, 13)
+        Me.lblTfR7.TabIndex = 41
+        Me.lblTfR7.Text = "IO 4"
+        Me.picTfSignalOffR7.Image = CType(resources.GetObject("picTfSignalOffR7.Image"), System.Drawing.Image)
+        Me.picTfSignalOffR7.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOffR7.Name = "picTfSignalOffR7"
+        Me.picTfSignalOffR7.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffR7.TabIndex = 34
+        Me.picTfSignalOffR7.TabStop = False
+        Me.picTfSignalOffY7.Image = CType(resources.GetObject("picTfSignalOffY7.Image"), System.Drawing.Image)
+        Me.picTfSignalOffY7.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOffY7.Name = "picTfSignalOffY7"
+        Me.picTfSignalOffY7.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffY7.TabIndex = 38
+        Me.picTfSignalOffY7.TabStop = False
+        Me.chkTfGrn7.AutoSize = True
+        Me.chkTfGrn7.Location = New System.Drawing.Point(42, 89)
+        Me.chkTfGrn7.Name = "chkTfGrn7"
+        Me.chkTfGrn7.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfGrn7.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfGrn7.TabIndex = 34
+        Me.chkTfGrn7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfGrn7.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkTfGrn7.UseVisualStyleBackColor = True
+        Me.picTfSignalOffG7.Image = CType(resources.GetObject("picTfSignalOffG7.Image"), System.Drawing.Image)
+        Me.picTfSignalOffG7.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOffG7.Name = "picTfSignalOffG7"
+        Me.picTfSignalOffG7.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffG7.TabIndex = 39
+        Me.picTfSignalOffG7.TabStop = False
+        Me.chkTfYel7.AutoSize = True
+        Me.chkTfYel7.Location = New System.Drawing.Point(42, 66)
+        Me.chkTfYel7.Name = "chkTfYel7"
+        Me.chkTfYel7.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfYel7.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfYel7.TabIndex = 33
+        Me.chkTfYel7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfYel7.UseVisualStyleBackColor = True
+        Me.picTfSignalOnG7.Image = My.Resources.Resources.GreenBallsm
+        Me.picTfSignalOnG7.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOnG7.Name = "picTfSignalOnG7"
+        Me.picTfSignalOnG7.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnG7.TabIndex = 29
+        Me.picTfSignalOnG7.TabStop = False
+        Me.chkTfRed7.AutoSize = True
+        Me.chkTfRed7.Location = New System.Drawing.Point(42, 43)
+        Me.chkTfRed7.Name = "chkTfRed7"
+        Me.chkTfRed7.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfRed7.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfRed7.TabIndex = 32
+        Me.chkTfRed7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfRed7.UseVisualStyleBackColor = True
+        Me.picTfSignalOnY7.Image = My.Resources.Resources.YellowBallsm
+        Me.picTfSignalOnY7.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOnY7.Name = "picTfSignalOnY7"
+        Me.picTfSignalOnY7.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnY7.TabIndex = 36
+        Me.picTfSignalOnY7.TabStop = False
+        Me.picTfSignalOnR7.Image = My.Resources.Resources.RedBallsm
+        Me.picTfSignalOnR7.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOnR7.Name = "picTfSignalOnR7"
+        Me.picTfSignalOnR7.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnR7.TabIndex = 35
+        Me.picTfSignalOnR7.TabStop = False
+        Me.txtTfCh7.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtTfCh7.Location = New System.Drawing.Point(5, 15)
+        Me.txtTfCh7.MaxLength = 10
+        Me.txtTfCh7.Multiline = True
+        Me.txtTfCh7.Name = "txtTfCh7"
+        Me.txtTfCh7.Size = New System.Drawing.Size(70, 20)
+        Me.txtTfCh7.TabIndex = 25
+        Me.txtTfCh7.Text = "<Name>"
+        Me.txtTfCh7.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.chkBiuOpto1_4.AutoSize = True
+        Me.chkBiuOpto1_4.Location = New System.Drawing.Point(567, 257)
+        Me.chkBiuOpto1_4.Name = "chkBiuOpto1_4"
+        Me.chkBiuOpto1_4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkBiuOpto1_4.Size = New System.Drawing.Size(58, 17)
+        Me.chkBiuOpto1_4.TabIndex = 167
+        Me.chkBiuOpto1_4.Text = "Opto 4"
+        Me.chkBiuOpto1_4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkBiuOpto1_4.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkBiuOpto1_4.UseVisualStyleBackColor = True
+        Me.chkBiuOpto1_3.AutoSize = True
+        Me.chkBiuOpto1_3.Location = New System.Drawing.Point(407, 257)
+        Me.chkBiuOpto1_3.Name = "chkBiuOpto1_3"
+        Me.chkBiuOpto1_3.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkBiuOpto1_3.Size = New System.Drawing.Size(58, 17)
+        Me.chkBiuOpto1_3.TabIndex = 166
+        Me.chkBiuOpto1_3.Text = "Opto 3"
+        Me.chkBiuOpto1_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkBiuOpto1_3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkBiuOpto1_3.UseVisualStyleBackColor = True
+        Me.chkBiuOpto1_2.AutoSize = True
+        Me.chkBiuOpto1_2.Location = New System.Drawing.Point(247, 257)
+        Me.chkBiuOpto1_2.Name = "chkBiuOpto1_2"
+        Me.chkBiuOpto1_2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkBiuOpto1_2.Size = New System.Drawing.Size(58, 17)
+        Me.chkBiuOpto1_2.TabIndex = 165
+        Me.chkBiuOpto1_2.Text = "Opto 2"
+        Me.chkBiuOpto1_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkBiuOpto1_2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkBiuOpto1_2.UseVisualStyleBackColor = True
+        Me.chkBiuOpto1_1.AutoSize = True
+        Me.chkBiuOpto1_1.Location = New System.Drawing.Point(87, 257)
+        Me.chkBiuOpto1_1.Name = "chkBiuOpto1_1"
+        Me.chkBiuOpto1_1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkBiuOpto1_1.Size = New System.Drawing.Size(58, 17)
+        Me.chkBiuOpto1_1.TabIndex = 164
+        Me.chkBiuOpto1_1.Text = "Opto 1"
+        Me.chkBiuOpto1_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkBiuOpto1_1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkBiuOpto1_1.UseVisualStyleBackColor = True
+        Me.txtBiuOpto1_4.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtBiuOpto1_4.Location = New System.Drawing.Point(495, 256)
+        Me.txtBiuOpto1_4.MaxLength = 10
+        Me.txtBiuOpto1_4.Multiline = True
+        Me.txtBiuOpto1_4.Name = "txtBiuOpto1_4"
+        Me.txtBiuOpto1_4.Size = New System.Drawing.Size(70, 17)
+        Me.txtBiuOpto1_4.TabIndex = 146
+        Me.txtBiuOpto1_4.Text = "Ped 4"
+        Me.txtBiuOpto1_3.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtBiuOpto1_3.Location = New System.Drawing.Point(335, 256)
+        Me.txtBiuOpto1_3.MaxLength = 10
+        Me.txtBiuOpto1_3.Multiline = True
+        Me.txtBiuOpto1_3.Name = "txtBiuOpto1_3"
+        Me.txtBiuOpto1_3.Size = New System.Drawing.Size(70, 17)
+        Me.txtBiuOpto1_3.TabIndex = 145
+        Me.txtBiuOpto1_3.Text = "Ped 3"
+        Me.grpTfChann6.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.grpTfChann6.ContextMenuStrip = Me.ContextMenuStripSignals
+        Me.grpTfChann6.Controls.Add(Me.lblTfG6)
+        Me.grpTfChann6.Controls.Add(Me.lblTfY6)
+        Me.grpTfChann6.Controls.Add(Me.lblTfR6)
+        Me.grpTfChann6.Controls.Add(Me.picTfSignalOffR6)
+        Me.grpTfChann6.Controls.Add(Me.picTfSignalOffY6)
+        Me.grpTfChann6.Controls.Add(Me.chkTfGrn6)
+        Me.grpTfChann6.Controls.Add(Me.picTfSignalOffG6)
+        Me.grpTfChann6.Controls.Add(Me.chkTfYel6)
+        Me.grpTfChann6.Controls.Add(Me.picTfSignalOnG6)
+        Me.grpTfChann6.Controls.Add(Me.chkTfRed6)
+        Me.grpTfChann6.Controls.Add(Me.picTfSignalOnY6)
+        Me.grpTfChann6.Controls.Add(Me.picTfSignalOnR6)
+        Me.grpTfChann6.Controls.Add(Me.txtTfCh6)
+        Me.grpTfChann6.Location = New System.Drawing.Point(516, 20)
+        Me.grpTfChann6.Name = "grpTfChann6"
+        Me.grpTfChann6.Size = New System.Drawing.Size(90, 110)
+        Me.grpTfChann6.TabIndex = 54
+        Me.grpTfChann6.TabStop = False
+        Me.grpTfChann6.Text = "Channel 6"
+        Me.lblTfG6.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.lblTfG6.AutoSize = True
+        Me.lblTfG6.Location = New System.Drawing.Point(5, 89)
+        Me.lblTfG6.Name = "lblTfG6"
+        Me.lblTfG6.Size = New System.Drawing.Size(27, 13)
+        Me.lblTfG6.TabIndex = 43
+        Me.lblTfG6.Text = "IO 3"
+        Me.lblTfY6.AutoSize = True
+        Me.lblTfY6.Location = New System.Drawing.Point(5, 66)
+        Me.lblTfY6.Name = "lblTfY6"
+        Me.lblTfY6.Size = New System.Drawing.Size(27, 13)
+        Me.lblTfY6.TabIndex = 42
+        Me.lblTfY6.Text = "IO 2"
+        Me.lblTfR6.AutoSize = True
+        Me.lblTfR6.Location = New System.Drawing.Point(5, 43)
+        Me.lblTfR6.Name = "lblTfR6"
+        Me.lblTfR6.Size = New System.Drawing.Size(27, 13)
+        Me.lblTfR6.TabIndex = 41
+        Me.lblTfR6.Text = "IO 1"
+        Me.picTfSignalOffR6.ErrorImage = Nothing
+        Me.picTfSignalOffR6.Image = CType(resources.GetObject("picTfSignalOffR6.Image"), System.Drawing.Image)
+        Me.picTfSignalOffR6.InitialImage = Nothing
+        Me.picTfSignalOffR6.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOffR6.Name = "picTfSignalOffR6"
+        Me.picTfSignalOffR6.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffR6.TabIndex = 34
+        Me.picTfSignalOffR6.TabStop = False
+        Me.picTfSignalOffY6.Image = CType(resources.GetObject("picTfSignalOffY6.Image"), System.Drawing.Image)
+        Me.picTfSignalOffY6.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOffY6.Name = "picTfSignalOffY6"
+        Me.picTfSignalOffY6.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffY6.TabIndex = 38
+        Me.picTfSignalOffY6.TabStop = False
+        Me.chkTfGrn6.AutoSize = True
+        Me.chkTfGrn6.Location = New System.Drawing.Point(42, 89)
+        Me.chkTfGrn6.Name = "chkTfGrn6"
+        Me.chkTfGrn6.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfGrn6.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfGrn6.TabIndex = 34
+        Me.chkTfGrn6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfGrn6.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkTfGrn6.UseVisualStyleBackColor = True
+        Me.picTfSignalOffG6.Image = CType(resources.GetObject("picTfSignalOffG6.Image"), System.Drawing.Image)
+        Me.picTfSignalOffG6.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOffG6.Name = "picTfSignalOffG6"
+        Me.picTfSignalOffG6.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffG6.TabIndex = 39
+        Me.picTfSignalOffG6.TabStop = False
+        Me.chkTfYel6.AutoSize = True
+        Me.chkTfYel6.Location = New System.Drawing.Point(42, 66)
+        Me.chkTfYel6.Name = "chkTfYel6"
+        Me.chkTfYel6.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfYel6.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfYel6.TabIndex = 33
+        Me.chkTfYel6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfYel6.UseVisualStyleBackColor = True
+        Me.picTfSignalOnG6.ErrorImage = Nothing
+        Me.picTfSignalOnG6.Image = My.Resources.Resources.GreenBallsm
+        Me.picTfSignalOnG6.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOnG6.Name = "picTfSignalOnG6"
+        Me.picTfSignalOnG6.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnG6.TabIndex = 29
+        Me.picTfSignalOnG6.TabStop = False
+        Me.chkTfRed6.AutoSize = True
+        Me.chkTfRed6.Location = New System.Drawing.Point(42, 43)
+        Me.chkTfRed6.Name = "chkTfRed6"
+        Me.chkTfRed6.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfRed6.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfRed6.TabIndex = 32
+        Me.chkTfRed6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfRed6.UseVisualStyleBackColor = True
+        Me.picTfSignalOnY6.Image = My.Resources.Resources.YellowBallsm
+        Me.picTfSignalOnY6.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOnY6.Name = "picTfSignalOnY6"
+        Me.picTfSignalOnY6.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnY6.TabIndex = 36
+        Me.picTfSignalOnY6.TabStop = False
+        Me.picTfSignalOnR6.Image = My.Resources.Resources.RedBallsm
+        Me.picTfSignalOnR6.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOnR6.Name = "picTfSignalOnR6"
+        Me.picTfSignalOnR6.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnR6.TabIndex = 35
+        Me.picTfSignalOnR6.TabStop = False
+        Me.txtTfCh6.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtTfCh6.Location = New System.Drawing.Point(10, 15)
+        Me.txtTfCh6.MaxLength = 10
+        Me.txtTfCh6.Multiline = True
+        Me.txtTfCh6.Name = "txtTfCh6"
+        Me.txtTfCh6.Size = New System.Drawing.Size(70, 20)
+        Me.txtTfCh6.TabIndex = 25
+        Me.txtTfCh6.Text = "<Name>"
+        Me.txtTfCh6.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.txtBiuOpto1_2.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtBiuOpto1_2.Location = New System.Drawing.Point(175, 256)
+        Me.txtBiuOpto1_2.MaxLength = 10
+        Me.txtBiuOpto1_2.Multiline = True
+        Me.txtBiuOpto1_2.Name = "txtBiuOpto1_2"
+        Me.txtBiuOpto1_2.Size = New System.Drawing.Size(70, 17)
+        Me.txtBiuOpto1_2.TabIndex = 144
+        Me.txtBiuOpto1_2.Text = "Ped 2"
+        Me.txtBiuOpto1_1.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtBiuOpto1_1.Location = New System.Drawing.Point(15, 256)
+        Me.txtBiuOpto1_1.MaxLength = 10
+        Me.txtBiuOpto1_1.Multiline = True
+        Me.txtBiuOpto1_1.Name = "txtBiuOpto1_1"
+        Me.txtBiuOpto1_1.Size = New System.Drawing.Size(70, 17)
+        Me.txtBiuOpto1_1.TabIndex = 143
+        Me.txtBiuOpto1_1.Text = "Ped 1"
+        Me.grpTfChann8.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.grpTfChann8.ContextMenuStrip = Me.ContextMenuStripSignals
+        Me.grpTfChann8.Controls.Add(Me.lblTfG8)
+        Me.grpTfChann8.Controls.Add(Me.lblTfY8)
+        Me.grpTfChann8.Controls.Add(Me.lblTfR8)
+        Me.grpTfChann8.Controls.Add(Me.picTfSignalOffR8)
+        Me.grpTfChann8.Controls.Add(Me.picTfSignalOffY8)
+        Me.grpTfChann8.Controls.Add(Me.chkTfGrn8)
+        Me.grpTfChann8.Controls.Add(Me.picTfSignalOffG8)
+        Me.grpTfChann8.Controls.Add(Me.chkTfYel8)
+        Me.grpTfChann8.Controls.Add(Me.picTfSignalOnG8)
+        Me.grpTfChann8.Controls.Add(Me.chkTfRed8)
+        Me.grpTfChann8.Controls.Add(Me.picTfSignalOnY8)
+        Me.grpTfChann8.Controls.Add(Me.picTfSignalOnR8)
+        Me.grpTfChann8.Controls.Add(Me.txtTfCh8)
+        Me.grpTfChann8.Location = New System.Drawing.Point(719, 20)
+        Me.grpTfChann8.Name = "grpTfChann8"
+        Me.grpTfChann8.Size = New System.Drawing.Size(90, 110)
+        Me.grpTfChann8.TabIndex = 52
+        Me.grpTfChann8.TabStop = False
+        Me.grpTfChann8.Text = "Channel 8"
+        Me.lblTfG8.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.lblTfG8.AutoSize = True
+        Me.lblTfG8.Location = New System.Drawing.Point(5, 89)
+        Me.lblTfG8.Name = "lblTfG8"
+        Me.lblTfG8.Size = New System.Drawing.Size(27, 13)
+        Me.lblTfG8.TabIndex = 43
+        Me.lblTfG8.Text = "IO 9"
+        Me.lblTfY8.AutoSize = True
+        Me.lblTfY8.Location = New System.Drawing.Point(5, 66)
+        Me.lblTfY8.Name = "lblTfY8"
+        Me.lblTfY8.Size = New System.Drawing.Size(27, 13)
+        Me.lblTfY8.TabIndex = 42
+        Me.lblTfY8.Text = "IO 8"
+        Me.lblTfR8.AutoSize = True
+        Me.lblTfR8.Location = New System.Drawing.Point(5, 43)
+        Me.lblTfR8.Name = "lblTfR8"
+        Me.lblTfR8.Size = New System.Drawing.Size(27, 13)
+        Me.lblTfR8.TabIndex = 41
+        Me.lblTfR8.Text = "IO 7"
+        Me.picTfSignalOffR8.Image = CType(resources.GetObject("picTfSignalOffR8.Image"), System.Drawing.Image)
+        Me.picTfSignalOffR8.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOffR8.Name = "picTfSignalOffR8"
+        Me.picTfSignalOffR8.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffR8.TabIndex = 34
+        Me.picTfSignalOffR8.TabStop = False
+        Me.picTfSignalOffY8.Image = CType(resources.GetObject("picTfSignalOffY8.Image"), System.Drawing.Image)
+        Me.picTfSignalOffY8.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOffY8.Name = "picTfSignalOffY8"
+        Me.picTfSignalOffY8.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffY8.TabIndex = 38
+        Me.picTfSignalOffY8.TabStop = False
+        Me.chkTfGrn8.AutoSize = True
+        Me.chkTfGrn8.Location = New System.Drawing.Point(42, 89)
+        Me.chkTfGrn8.Name = "chkTfGrn8"
+        Me.chkTfGrn8.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfGrn8.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfGrn8.TabIndex = 34
+        Me.chkTfGrn8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfGrn8.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkTfGrn8.UseVisualStyleBackColor = True
+        Me.picTfSignalOffG8.Image = CType(resources.GetObject("picTfSignalOffG8.Image"), System.Drawing.Image)
+        Me.picTfSignalOffG8.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOffG8.Name = "picTfSignalOffG8"
+        Me.picTfSignalOffG8.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffG8.TabIndex = 39
+        Me.picTfSignalOffG8.TabStop = False
+        Me.chkTfYel8.AutoSize = True
+        Me.chkTfYel8.Location = New System.Drawing.Point(42, 66)
+        Me.chkTfYel8.Name = "chkTfYel8"
+        Me.chkTfYel8.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfYel8.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfYel8.TabIndex = 33
+        Me.chkTfYel8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfYel8.UseVisualStyleBackColor = True
+        Me.picTfSignalOnG8.ErrorImage = Nothing
+        Me.picTfSignalOnG8.Image = My.Resources.Resources.GreenBallsm
+        Me.picTfSignalOnG8.InitialImage = Nothing
+        Me.picTfSignalOnG8.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOnG8.Name = "picTfSignalOnG8"
+        Me.picTfSignalOnG8.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnG8.TabIndex = 29
+        Me.picTfSignalOnG8.TabStop = False
+        Me.chkTfRed8.AutoSize = True
+        Me.chkTfRed8.Location = New System.Drawing.Point(42, 43)
+        Me.chkTfRed8.Name = "chkTfRed8"
+        Me.chkTfRed8.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfRed8.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfRed8.TabIndex = 32
+        Me.chkTfRed8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfRed8.UseVisualStyleBackColor = True
+        Me.picTfSignalOnY8.Image = My.Resources.Resources.YellowBallsm
+        Me.picTfSignalOnY8.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOnY8.Name = "picTfSignalOnY8"
+        Me.picTfSignalOnY8.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnY8.TabIndex = 36
+        Me.picTfSignalOnY8.TabStop = False
+        Me.picTfSignalOnR8.Image = My.Resources.Resources.RedBallsm
+        Me.picTfSignalOnR8.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOnR8.Name = "picTfSignalOnR8"
+        Me.picTfSignalOnR8.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnR8.TabIndex = 35
+        Me.picTfSignalOnR8.TabStop = False
+        Me.txtTfCh8.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtTfCh8.Location = New System.Drawing.Point(5, 15)
+        Me.txtTfCh8.MaxLength = 10
+        Me.txtTfCh8.Multiline = True
+        Me.txtTfCh8.Name = "txtTfCh8"
+        Me.txtTfCh8.Size = New System.Drawing.Size(70, 20)
+        Me.txtTfCh8.TabIndex = 25
+        Me.txtTfCh8.Text = "<Name>"
+        Me.txtTfCh8.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.grpTfChann2.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.grpTfChann2.ContextMenuStrip = Me.ContextMenuStripSignals
+        Me.grpTfChann2.Controls.Add(Me.lblTfG2)
+        Me.grpTfChann2.Controls.Add(Me.lblTfY2)
+        Me.grpTfChann2.Controls.Add(Me.lblTfR2)
+        Me.grpTfChann2.Controls.Add(Me.picTfSignalOffR2)
+        Me.grpTfChann2.Controls.Add(Me.picTfSignalOffY2)
+        Me.grpTfChann2.Controls.Add(Me.chkTfGrn2)
+        Me.grpTfChann2.Controls.Add(Me.picTfSignalOffG2)
+        Me.grpTfChann2.Controls.Add(Me.chkTfYel2)
+        Me.grpTfChann2.Controls.Add(Me.picTfSignalOnG2)
+        Me.grpTfChann2.Controls.Add(Me.chkTfRed2)
+        Me.grpTfChann2.Controls.Add(Me.picTfSignalOnY2)
+        Me.grpTfChann2.Controls.Add(Me.picTfSignalOnR2)
+        Me.grpTfChann2.Controls.Add(Me.txtTfCh2)
+        Me.grpTfChann2.Location = New System.Drawing.Point(112, 20)
+        Me.grpTfChann2.Name = "grpTfChann2"
+        Me.grpTfChann2.Size = New System.Drawing.Size(90, 110)
+        Me.grpTfChann2.TabIndex = 46
+        Me.grpTfChann2.TabStop = False
+        Me.grpTfChann2.Text = "Channel 2"
+        Me.lblTfG2.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.lblTfG2.AutoSize = True
+        Me.lblTfG2.Location = New System.Drawing.Point(5, 89)
+        Me.lblTfG2.Name = "lblTfG2"
+        Me.lblTfG2.Size = New System.Drawing.Size(24, 13)
+        Me.lblTfG2.TabIndex = 43
+        Me.lblTfG2.Text = "O 6"
+        Me.lblTfY2.AutoSize = True
+        Me.lblTfY2.Location = New System.Drawing.Point(5, 66)
+        Me.lblTfY2.Name = "lblTfY2"
+        Me.lblTfY2.Size = New System.Drawing.Size(24, 13)
+        Me.lblTfY2.TabIndex = 42
+        Me.lblTfY2.Text = "O 5"
+        Me.lblTfR2.AutoSize = True
+        Me.lblTfR2.Location = New System.Drawing.Point(5, 43)
+        Me.lblTfR2.Name = "lblTfR2"
+        Me.lblTfR2.Size = New System.Drawing.Size(24, 13)
+        Me.lblTfR2.TabIndex = 41
+        Me.lblTfR2.Text = "O 4"
+        Me.picTfSignalOffR2.ErrorImage = Nothing
+        Me.picTfSignalOffR2.Image = CType(resources.GetObject("picTfSignalOffR2.Image"), System.Drawing.Image)
+        Me.picTfSignalOffR2.InitialImage = Nothing
+        Me.picTfSignalOffR2.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOffR2.Name = "picTfSignalOffR2"
+        Me.picTfSignalOffR2.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffR2.TabIndex = 34
+        Me.picTfSignalOffR2.TabStop = False
+        Me.picTfSignalOffY2.Image = CType(resources.GetObject("picTfSignalOffY2.Image"), System.Drawing.Image)
+        Me.picTfSignalOffY2.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOffY2.Name = "picTfSignalOffY2"
+        Me.picTfSignalOffY2.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffY2.TabIndex = 38
+        Me.picTfSignalOffY2.TabStop = False
+        Me.chkTfGrn2.AutoSize = True
+        Me.chkTfGrn2.Location = New System.Drawing.Point(42, 89)
+        Me.chkTfGrn2.Name = "chkTfGrn2"
+        Me.chkTfGrn2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfGrn2.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfGrn2.TabIndex = 34
+        Me.chkTfGrn2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfGrn2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkTfGrn2.UseVisualStyleBackColor = True
+        Me.picTfSignalOffG2.Image = CType(resources.GetObject("picTfSignalOffG2.Image"), System.Drawing.Image)
+        Me.picTfSignalOffG2.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOffG2.Name = "picTfSignalOffG2"
+        Me.picTfSignalOffG2.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffG2.TabIndex = 39
+        Me.picTfSignalOffG2.TabStop = False
+        Me.chkTfYel2.AutoSize = True
+        Me.chkTfYel2.Location = New System.Drawing.Point(42, 66)
+        Me.chkTfYel2.Name = "chkTfYel2"
+        Me.chkTfYel2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfYel2.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfYel2.TabIndex = 33
+        Me.chkTfYel2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfYel2.UseVisualStyleBackColor = True
+        Me.picTfSignalOnG2.ErrorImage = Nothing
+        Me.picTfSignalOnG2.Image = My.Resources.Resources.GreenBallsm
+        Me.picTfSignalOnG2.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOnG2.Name = "picTfSignalOnG2"
+        Me.picTfSignalOnG2.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnG2.TabIndex = 29
+        Me.picTfSignalOnG2.TabStop = False
+        Me.chkTfRed2.AutoSize = True
+        Me.chkTfRed2.Location = New System.Drawing.Point(42, 43)
+        Me.chkTfRed2.Name = "chkTfRed2"
+        Me.chkTfRed2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfRed2.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfRed2.TabIndex = 32
+        Me.chkTfRed2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfRed2.UseVisualStyleBackColor = True
+        Me.picTfSignalOnY2.Image = My.Resources.Resources.YellowBallsm
+        Me.picTfSignalOnY2.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOnY2.Name = "picTfSignalOnY2"
+        Me.picTfSignalOnY2.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnY2.TabIndex = 36
+        Me.picTfSignalOnY2.TabStop = False
+        Me.picTfSignalOnR2.Image = My.Resources.Resources.RedBallsm
+        Me.picTfSignalOnR2.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOnR2.Name = "picTfSignalOnR2"
+        Me.picTfSignalOnR2.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnR2.TabIndex = 35
+        Me.picTfSignalOnR2.TabStop = False
+        Me.txtTfCh2.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtTfCh2.Location = New System.Drawing.Point(10, 15)
+        Me.txtTfCh2.MaxLength = 10
+        Me.txtTfCh2.Multiline = True
+        Me.txtTfCh2.Name = "txtTfCh2"
+        Me.txtTfCh2.Size = New System.Drawing.Size(70, 20)
+        Me.txtTfCh2.TabIndex = 25
+        Me.txtTfCh2.Text = "<Name>"
+        Me.txtTfCh2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.grpTfChann4.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.grpTfChann4.ContextMenuStrip = Me.ContextMenuStripSignals
+        Me.grpTfChann4.Controls.Add(Me.lblTfG4)
+        Me.grpTfChann4.Controls.Add(Me.lblTfY4)
+        Me.grpTfChann4.Controls.Add(Me.lblTfR4)
+        Me.grpTfChann4.Controls.Add(Me.picTfSignalOffR4)
+        Me.grpTfChann4.Controls.Add(Me.picTfSignalOffY4)
+        Me.grpTfChann4.Controls.Add(Me.chkTfGrn4)
+        Me.grpTfChann4.Controls.Add(Me.picTfSignalOffG4)
+        Me.grpTfChann4.Controls.Add(Me.chkTfYel4)
+        Me.grpTfChann4.Controls.Add(Me.picTfSignalOnG4)
+        Me.grpTfChann4.Controls.Add(Me.chkTfRed4)
+        Me.grpTfChann4.Controls.Add(Me.picTfSignalOnY4)
+        Me.grpTfChann4.Controls.Add(Me.picTfSignalOnR4)
+        Me.grpTfChann4.Controls.Add(Me.txtTfCh4)
+        Me.grpTfChann4.Location = New System.Drawing.Point(314, 20)
+        Me.grpTfChann4.Name = "grpTfChann4"
+        Me.grpTfChann4.Size = New System.Drawing.Size(90, 110)
+        Me.grpTfChann4.TabIndex = 44
+        Me.grpTfChann4.TabStop = False
+        Me.grpTfChann4.Text = "Channel 4"
+        Me.lblTfG4.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.lblTfG4.AutoSize = True
+        Me.lblTfG4.Location = New System.Drawing.Point(5, 89)
+        Me.lblTfG4.Name = "lblTfG4"
+        Me.lblTfG4.Size = New System.Drawing.Size(30, 13)
+        Me.lblTfG4.TabIndex = 43
+        Me.lblTfG4.Text = "O 12"
+        Me.lblTfY4.AutoSize = True
+        Me.lblTfY4.Location = New System.Drawing.Point(5, 66)
+        Me.lblTfY4.Name = "lblTfY4"
+        Me.lblTfY4.Size = New System.Drawing.Size(30, 13)
+        Me.lblTfY4.TabIndex = 42
+        Me.lblTfY4.Text = "O 11"
+        Me.lblTfR4.AutoSize = True
+        Me.lblTfR4.Location = New System.Drawing.Point(5, 43)
+        Me.lblTfR4.Name = "lblTfR4"
+        Me.lblTfR4.Size = New System.Drawing.Size(30, 13)
+        Me.lblTfR4.TabIndex = 41
+        Me.lblTfR4.Text = "O 10"
+        Me.picTfSignalOffR4.Image = CType(resources.GetObject("picTfSignalOffR4.Image"), System.Drawing.Image)
+        Me.picTfSignalOffR4.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOffR4.Name = "picTfSignalOffR4"
+        Me.picTfSignalOffR4.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffR4.TabIndex = 34
+        Me.picTfSignalOffR4.TabStop = False
+        Me.picTfSignalOffY4.Image = CType(resources.GetObject("picTfSignalOffY4.Image"), System.Drawing.Image)
+        Me.picTfSignalOffY4.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOffY4.Name = "picTfSignalOffY4"
+        Me.picTfSignalOffY4.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffY4.TabIndex = 38
+        Me.picTfSignalOffY4.TabStop = False
+        Me.chkTfGrn4.AutoSize = True
+        Me.chkTfGrn4.Location = New System.Drawing.Point(42, 89)
+        Me.chkTfGrn4.Name = "chkTfGrn4"
+        Me.chkTfGrn4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfGrn4.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfGrn4.TabIndex = 34
+        Me.chkTfGrn4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfGrn4.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkTfGrn4.UseVisualStyleBackColor = True
+        Me.picTfSignalOffG4.Image = CType(resources.GetObject("picTfSignalOffG4.Image"), System.Drawing.Image)
+        Me.picTfSignalOffG4.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOffG4.Name = "picTfSignalOffG4"
+        Me.picTfSignalOffG4.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffG4.TabIndex = 39
+        Me.picTfSignalOffG4.TabStop = False
+        Me.chkTfYel4.AutoSize = True
+        Me.chkTfYel4.Location = New System.Drawing.Point(42, 66)
+        Me.chkTfYel4.Name = "chkTfYel4"
+        Me.chkTfYel4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfYel4.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfYel4.TabIndex = 33
+        Me.chkTfYel4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfYel4.UseVisualStyleBackColor = True
+        Me.picTfSignalOnG4.ErrorImage = Nothing
+        Me.picTfSignalOnG4.Image = My.Resources.Resources.GreenBallsm
+        Me.picTfSignalOnG4.InitialImage = Nothing
+        Me.picTfSignalOnG4.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOnG4.Name = "picTfSignalOnG4"
+        Me.picTfSignalOnG4.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnG4.TabIndex = 29
+        Me.picTfSignalOnG4.TabStop = False
+        Me.chkTfRed4.AutoSize = True
+        Me.chkTfRed4.Location = New System.Drawing.Point(42, 43)
+        Me.chkTfRed4.Name = "chkTfRed4"
+        Me.chkTfRed4.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfRed4.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfRed4.TabIndex = 32
+        Me.chkTfRed4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfRed4.UseVisualStyleBackColor = True
+        Me.picTfSignalOnY4.Image = My.Resources.Resources.YellowBallsm
+        Me.picTfSignalOnY4.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOnY4.Name = "picTfSignalOnY4"
+        Me.picTfSignalOnY4.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnY4.TabIndex = 36
+        Me.picTfSignalOnY4.TabStop = False
+        Me.picTfSignalOnR4.Image = My.Resources.Resources.RedBallsm
+        Me.picTfSignalOnR4.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOnR4.Name = "picTfSignalOnR4"
+        Me.picTfSignalOnR4.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnR4.TabIndex = 35
+        Me.picTfSignalOnR4.TabStop = False
+        Me.txtTfCh4.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.txtTfCh4.Location = New System.Drawing.Point(5, 15)
+        Me.txtTfCh4.MaxLength = 10
+        Me.txtTfCh4.Multiline = True
+        Me.txtTfCh4.Name = "txtTfCh4"
+        Me.txtTfCh4.Size = New System.Drawing.Size(70, 20)
+        Me.txtTfCh4.TabIndex = 25
+        Me.txtTfCh4.Text = "<Name>"
+        Me.txtTfCh4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.grpTfChann3.BackColor = System.Drawing.SystemColors.ControlDark
+        Me.grpTfChann3.ContextMenuStrip = Me.ContextMenuStripSignals
+        Me.grpTfChann3.Controls.Add(Me.lblTfG3)
+        Me.grpTfChann3.Controls.Add(Me.lblTfY3)
+        Me.grpTfChann3.Controls.Add(Me.lblTfR3)
+        Me.grpTfChann3.Controls.Add(Me.picTfSignalOffR3)
+        Me.grpTfChann3.Controls.Add(Me.picTfSignalOffY3)
+        Me.grpTfChann3.Controls.Add(Me.chkTfGrn3)
+        Me.grpTfChann3.Controls.Add(Me.picTfSignalOffG3)
+        Me.grpTfChann3.Controls.Add(Me.chkTfYel3)
+        Me.grpTfChann3.Controls.Add(Me.picTfSignalOnG3)
+        Me.grpTfChann3.Controls.Add(Me.chkTfRed3)
+        Me.grpTfChann3.Controls.Add(Me.picTfSignalOnY3)
+        Me.grpTfChann3.Controls.Add(Me.picTfSignalOnR3)
+        Me.grpTfChann3.Controls.Add(Me.txtTfCh3)
+        Me.grpTfChann3.Location = New System.Drawing.Point(213, 20)
+        Me.grpTfChann3.Name = "grpTfChann3"
+        Me.grpTfChann3.Size = New System.Drawing.Size(90, 110)
+        Me.grpTfChann3.TabIndex = 42
+        Me.grpTfChann3.TabStop = False
+        Me.grpTfChann3.Text = "Channel 3"
+        Me.lblTfG3.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.lblTfG3.AutoSize = True
+        Me.lblTfG3.Location = New System.Drawing.Point(5, 89)
+        Me.lblTfG3.Name = "lblTfG3"
+        Me.lblTfG3.Size = New System.Drawing.Size(24, 13)
+        Me.lblTfG3.TabIndex = 43
+        Me.lblTfG3.Text = "O 9"
+        Me.lblTfY3.AutoSize = True
+        Me.lblTfY3.Location = New System.Drawing.Point(5, 66)
+        Me.lblTfY3.Name = "lblTfY3"
+        Me.lblTfY3.Size = New System.Drawing.Size(24, 13)
+        Me.lblTfY3.TabIndex = 42
+        Me.lblTfY3.Text = "O 8"
+        Me.lblTfR3.AutoSize = True
+        Me.lblTfR3.Location = New System.Drawing.Point(5, 43)
+        Me.lblTfR3.Name = "lblTfR3"
+        Me.lblTfR3.Size = New System.Drawing.Size(24, 13)
+        Me.lblTfR3.TabIndex = 41
+        Me.lblTfR3.Text = "O 7"
+        Me.picTfSignalOffR3.Image = CType(resources.GetObject("picTfSignalOffR3.Image"), System.Drawing.Image)
+        Me.picTfSignalOffR3.Location = New System.Drawing.Point(63, 39)
+        Me.picTfSignalOffR3.Name = "picTfSignalOffR3"
+        Me.picTfSignalOffR3.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffR3.TabIndex = 34
+        Me.picTfSignalOffR3.TabStop = False
+        Me.picTfSignalOffY3.Image = CType(resources.GetObject("picTfSignalOffY3.Image"), System.Drawing.Image)
+        Me.picTfSignalOffY3.Location = New System.Drawing.Point(63, 62)
+        Me.picTfSignalOffY3.Name = "picTfSignalOffY3"
+        Me.picTfSignalOffY3.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffY3.TabIndex = 38
+        Me.picTfSignalOffY3.TabStop = False
+        Me.chkTfGrn3.AutoSize = True
+        Me.chkTfGrn3.Location = New System.Drawing.Point(42, 89)
+        Me.chkTfGrn3.Name = "chkTfGrn3"
+        Me.chkTfGrn3.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfGrn3.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfGrn3.TabIndex = 34
+        Me.chkTfGrn3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfGrn3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.chkTfGrn3.UseVisualStyleBackColor = True
+        Me.picTfSignalOffG3.Image = CType(resources.GetObject("picTfSignalOffG3.Image"), System.Drawing.Image)
+        Me.picTfSignalOffG3.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOffG3.Name = "picTfSignalOffG3"
+        Me.picTfSignalOffG3.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOffG3.TabIndex = 39
+        Me.picTfSignalOffG3.TabStop = False
+        Me.chkTfYel3.AutoSize = True
+        Me.chkTfYel3.Location = New System.Drawing.Point(42, 66)
+        Me.chkTfYel3.Name = "chkTfYel3"
+        Me.chkTfYel3.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.chkTfYel3.Size = New System.Drawing.Size(15, 14)
+        Me.chkTfYel3.TabIndex = 33
+        Me.chkTfYel3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.chkTfYel3.UseVisualStyleBackColor = True
+        Me.picTfSignalOnG3.Image = My.Resources.Resources.GreenBallsm
+        Me.picTfSignalOnG3.Location = New System.Drawing.Point(63, 85)
+        Me.picTfSignalOnG3.Name = "picTfSignalOnG3"
+        Me.picTfSignalOnG3.Size = New System.Drawing.Size(20, 20)
+        Me.picTfSignalOnG3.TabIndex = 29
+        Me.picTfSignalOnG3.TabStop = False
+        Me.chkTfRed3.AutoSize = True
+    End Sub
+
+End Class

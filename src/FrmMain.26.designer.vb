@@ -1,0 +1,61 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkSIU1_0 As CheckBox
+    Friend WithEvents txtSIU1_1 As TextBox
+    Friend WithEvents ShapeContainer6 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpInputLED1_0 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED1_1 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED1_2 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED1_3 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED1_4 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents lblInputSiu1 As Label
+    Friend WithEvents chkSIU1_9 As CheckBox
+    Friend WithEvents chkSIU1_8 As CheckBox
+    Friend WithEvents chkSIU1_7 As CheckBox
+    Friend WithEvents txtSIU1_9 As TextBox
+    Friend WithEvents txtSIU1_8 As TextBox
+    Friend WithEvents txtSIU1_7 As TextBox
+    Friend WithEvents chkSIU1_6 As CheckBox
+    Friend WithEvents chkSIU1_5 As CheckBox
+    Friend WithEvents txtSIU1_6 As TextBox
+    Friend WithEvents txtSIU1_5 As TextBox
+    Friend WithEvents chkSIU1_19 As CheckBox
+    Friend WithEvents chkSIU1_18 As CheckBox
+    Friend WithEvents chkSIU1_17 As CheckBox
+    Friend WithEvents txtSIU1_19 As TextBox
+    Friend WithEvents txtSIU1_18 As TextBox
+    Friend WithEvents txtSIU1_17 As TextBox
+    Friend WithEvents chkSIU1_16 As CheckBox
+    Friend WithEvents chkSIU1_15 As CheckBox
+    Friend WithEvents txtSIU1_16 As TextBox
+    Friend WithEvents txtSIU1_15 As TextBox
+    Friend WithEvents chkSIU1_14 As CheckBox
+    Friend WithEvents chkSIU1_13 As CheckBox
+    Friend WithEvents chkSIU1_12 As CheckBox
+    Friend WithEvents txtSIU1_14 As TextBox
+    Friend WithEvents txtSIU1_13 As TextBox
+    Friend WithEvents txtSIU1_12 As TextBox
+    Friend WithEvents chkSIU1_11 As CheckBox
+    Friend WithEvents chkSIU1_10 As CheckBox
+    Friend WithEvents txtSIU1_11 As TextBox
+    Friend WithEvents txtSIU1_10 As TextBox
+    Friend WithEvents chkSIU1_39 As CheckBox
+    Friend WithEvents chkSIU1_38 As CheckBox
+    Friend WithEvents chkSIU1_37 As CheckBox
+    Friend WithEvents txtSIU1_39 As TextBox
+    Friend WithEvents txtSIU1_38 As TextBox
+    Friend WithEvents txtSIU1_37 As TextBox
+    Friend WithEvents chkSIU1_36 As CheckBox
+    Friend WithEvents chkSIU1_35 As CheckBox
+    Friend WithEvents txtSIU1_36 As TextBox
+    Friend WithEvents txtSIU1_35 As TextBox
+    Friend WithEvents chkSIU1_34 As CheckBox
+    Friend WithEvents chkSIU1_33 As CheckBox
+    Friend WithEvents chkSIU1_32 As CheckBox
+    Friend WithEvents txtSIU1_34 As TextBox
+    Friend WithEvents txtSIU1_33 As TextBox
+    Friend WithEvents txtSIU1_32 As TextBox
+    Friend WithEvents chkSIU1_31 As CheckBox
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnClearCuCheckboxes As Button
+    Friend WithEvents picCuComm As PictureBox
+    Friend WithEvents lblCuComm As Label
+    Friend WithEvents ShapeContainer9 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpCuComm As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents TimerMC As Timer
+    Friend WithEvents ToolStripStatusSiuVersion As ToolStripStatusLabel
+    Friend WithEvents ViewToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SerialLogToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As ToolStripSeparator
+    Friend WithEvents CMUStatusToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents IOMapsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents WindowToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents CascadeToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents lblInputSiu2 As Label
+    Friend WithEvents lblInputSiu3 As Label
+    Friend WithEvents lblInputSiu4 As Label
+    Friend WithEvents lblInputSiu5 As Label
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents grpSerialLogControlSiu As GroupBox
+    Friend WithEvents btnDisplaySiuSerialLog As Button
+    Friend WithEvents btnClearSiuSerialLog As Button
+    Friend WithEvents grpSerialLogControlCu As GroupBox
+    Friend WithEvents btnDisplayCuSerialLog As Button
+    Friend WithEvents btnClearCuSerialLog As Button
+    Friend WithEvents Recent1ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Recent2ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Recent3ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Recent4ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Recent5ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As ToolStripSeparator
+    Friend WithEvents pnlInputSiu2 As Panel
+    Friend WithEvents grpInputSIU2 As GroupBox
+    Friend WithEvents lblSIUopto2_4 As Label
+    Friend WithEvents lblSIUopto2_3 As Label
+    Friend WithEvents lblSIUopto2_2 As Label
+    Friend WithEvents lblSIUopto2_1 As Label
+    Friend WithEvents txtSIU2_55 As TextBox
+    Friend WithEvents chkSIU2_55 As CheckBox
+    Friend WithEvents chkSIU2_59 As CheckBox
+    Friend WithEvents chkSIU2_58 As CheckBox
+    Friend WithEvents chkSIU2_57 As CheckBox
+    Friend WithEvents chkSIU2_56 As CheckBox
+    Friend WithEvents txtSIU2_54 As TextBox
+    Friend WithEvents chkSIU2_54 As CheckBox
+    Friend WithEvents txtSIU2_26 As TextBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkSIU2_35 As CheckBox
+    Friend WithEvents txtSIU2_36 As TextBox
+    Friend WithEvents txtSIU2_35 As TextBox
+    Friend WithEvents chkSIU2_34 As CheckBox
+    Friend WithEvents chkSIU2_33 As CheckBox
+    Friend WithEvents chkSIU2_32 As CheckBox
+    Friend WithEvents txtSIU2_34 As TextBox
+    Friend WithEvents txtSIU2_33 As TextBox
+    Friend WithEvents txtSIU2_32 As TextBox
+    Friend WithEvents chkSIU2_31 As CheckBox
+    Friend WithEvents chkSIU2_30 As CheckBox
+    Friend WithEvents txtSIU2_31 As TextBox
+    Friend WithEvents chkSIU2_29 As CheckBox
+    Friend WithEvents chkSIU2_28 As CheckBox
+    Friend WithEvents chkSIU2_27 As CheckBox
+    Friend WithEvents txtSIU2_29 As TextBox
+    Friend WithEvents txtSIU2_27 As TextBox
+    Friend WithEvents chkSIU2_26 As CheckBox
+    Friend WithEvents chkSIU2_25 As CheckBox
+    Friend WithEvents txtSIU2_25 As TextBox
+    Friend WithEvents chkSIU2_24 As CheckBox
+    Friend WithEvents chkSIU2_23 As CheckBox
+    Friend WithEvents chkSIU2_22 As CheckBox
+    Friend WithEvents txtSIU2_24 As TextBox
+    Friend WithEvents txtSIU2_23 As TextBox
+    Friend WithEvents txtSIU2_22 As TextBox
+    Friend WithEvents chkSIU2_21 As CheckBox
+    Friend WithEvents chkSIU2_20 As CheckBox
+    Friend WithEvents txtSIU2_21 As TextBox
+    Friend WithEvents txtSIU2_20 As TextBox
+    Friend WithEvents chkSIU2_19 As CheckBox
+    Friend WithEvents chkSIU2_18 As CheckBox
+    Friend WithEvents chkSIU2_17 As CheckBox
+    Friend WithEvents txtSIU2_19 As TextBox
+    Friend WithEvents txtSIU2_18 As TextBox
+    Friend WithEvents txtSIU2_17 As TextBox
+    Friend WithEvents chkSIU2_16 As CheckBox
+    Friend WithEvents chkSIU2_15 As CheckBox
+    Friend WithEvents txtSIU2_16 As TextBox
+    Friend WithEvents txtSIU2_15 As TextBox
+    Friend WithEvents chkSIU2_14 As CheckBox
+    Friend WithEvents chkSIU2_13 As CheckBox
+    Friend WithEvents chkSIU2_12 As CheckBox
+    Friend WithEvents txtSIU2_14 As TextBox
+    Friend WithEvents txtSIU2_13 As TextBox
+    Friend WithEvents txtSIU2_12 As TextBox
+    Friend WithEvents chkSIU2_11 As CheckBox
+End Class

@@ -1,0 +1,62 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkSIU5_29 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_28 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_27 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_29 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_27 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_26 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_25 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_25 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_24 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_23 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_22 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_24 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_23 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_22 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_21 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_20 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_21 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_20 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_19 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_18 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_17 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_19 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_18 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_17 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_16 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_15 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_16 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_15 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_14 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_14 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_13 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_12 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_11 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_10 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_9 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_8 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_7 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSIU5_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIU5_6 As System.Windows.Forms.TextBox
+    Friend WithEvents txtSIU5_5 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIU5_0 As System.Windows.Forms.CheckBox
+    Friend WithEvents ShapeContainer5 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpInputLED5_55 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED5_54 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED5_4 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED5_3 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED5_2 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED5_1 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpInputLED5_59 As Microsoft.VisualBasic.PowerPacks.OvalShape
+
+End Class

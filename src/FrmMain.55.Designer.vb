@@ -1,0 +1,57 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LADOT332ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LADOT332_AUXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LADOT337ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents grpDetSlot1_7 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpCh1_28 As System.Windows.Forms.GroupBox
+    Friend WithEvents ShapeContainer142 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpDetLED1_33 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents grpCh1_27 As System.Windows.Forms.GroupBox
+    Friend WithEvents ShapeContainer143 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpDetLED1_32 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents grpCh1_26 As System.Windows.Forms.GroupBox
+    Friend WithEvents ShapeContainer144 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpDetLED1_31 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents grpCh1_25 As System.Windows.Forms.GroupBox
+    Friend WithEvents ShapeContainer145 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpDetLED1_30 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents grpDetSlot2_7 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpCh2_28 As System.Windows.Forms.GroupBox
+    Friend WithEvents ShapeContainer146 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpDetLED2_33 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents grpCh2_27 As System.Windows.Forms.GroupBox
+    Friend WithEvents ShapeContainer147 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpDetLED2_32 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents grpCh2_26 As System.Windows.Forms.GroupBox
+    Friend WithEvents ShapeContainer148 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpDetLED2_31 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents grpCh2_25 As System.Windows.Forms.GroupBox
+    Friend WithEvents ShapeContainer149 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents shpDetLED2_30 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents chkSIUOut1_56 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIUOut1_56 As System.Windows.Forms.TextBox
+    Friend WithEvents chkSIUOut1_55 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtSIUOut1_55 As System.Windows.Forms.TextBox
+    Friend WithEvents shpSIUOut1_55 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents shpSIUOut1_56 As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents TEESToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TEES332ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TEES332_AUXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AtccStandardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AtccIOComboToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AtccNYCDOTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeaconsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeaconRedDriverToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeaconYellowDriverToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeaconGreenDriverToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeaconRedYellowDriverToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeaconRedGreenDriverToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeaconYellowGreenDriverToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeaconRedYellowGreenDriverToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NEMATS2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TFBIU1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TFBIU2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TFBIU3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,52 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents shpBiuI1_3 As PowerPacks.OvalShape
+    Friend WithEvents shpBiuI1_2 As PowerPacks.OvalShape
+    Friend WithEvents shpBiuI1_1 As PowerPacks.OvalShape
+    Friend WithEvents shpBiuIO1_23 As PowerPacks.OvalShape
+    Friend WithEvents shpBiuIO1_22 As PowerPacks.OvalShape
+    Friend WithEvents shpBiuIO1_21 As PowerPacks.OvalShape
+    Friend WithEvents shpBiuIO1_20 As PowerPacks.OvalShape
+    Friend WithEvents shpBiuI1_8 As PowerPacks.OvalShape
+    Friend WithEvents shpBiuI1_7 As PowerPacks.OvalShape
+    Friend WithEvents shpBiuI1_6 As PowerPacks.OvalShape
+    Friend WithEvents lblTfBiu2 As Windows.Forms.Label
+    Friend WithEvents lblTfBiu3 As Windows.Forms.Label
+    Friend WithEvents lblTfBiu4 As Windows.Forms.Label
+    Friend WithEvents lblDetBiu9 As Windows.Forms.Label
+    Friend WithEvents lblDetBiu10 As Windows.Forms.Label
+    Friend WithEvents lblDetBiu11 As Windows.Forms.Label
+    Friend WithEvents lblDetBiu12 As Windows.Forms.Label
+    Friend WithEvents ViewOperationManualToolStripMenuItem As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ddbtnViewBius As Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ddbtnShow1 As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ddbtnShow2 As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnHideBiu1 As Windows.Forms.Button
+    Friend WithEvents ddbtnShow3 As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ddbtnShow4 As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ddbtnShow5 As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ddbtnShow6 As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ddbtnShow7 As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ddbtnShow8 As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnHideSiu1 As Windows.Forms.Button
+    Friend WithEvents btnHideSiu2 As Windows.Forms.Button
+    Friend WithEvents btnHideOutputSiu1 As Windows.Forms.Button
+    Friend WithEvents btnHideSiu3 As Windows.Forms.Button
+    Friend WithEvents btnHideSiu5 As Windows.Forms.Button
+    Friend WithEvents btnHideSiuOutput2 As Windows.Forms.Button
+    Friend WithEvents btnHideSiu4 As Windows.Forms.Button
+    Friend WithEvents FyaProtLeftModeGHToolStripMenuItem As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents grpTfChann5 As GroupBox
+    Friend WithEvents lblTfG5 As Label
+    Friend WithEvents lblTfY5 As Label
+    Friend WithEvents lblTfR5 As Label
+    Friend WithEvents picTfSignalOffR5 As PictureBox
+    Friend WithEvents picTfSignalOffY5 As PictureBox
+    Friend WithEvents chkTfGrn5 As CheckBox
+    Friend WithEvents picTfSignalOffG5 As PictureBox
+    Friend WithEvents chkTfYel5 As CheckBox
+    Friend WithEvents picTfSignalOnG5 As PictureBox
+    Friend WithEvents chkTfRed5 As CheckBox
+    Friend WithEvents picTfSignalOnY5 As PictureBox
+End Class

@@ -1,0 +1,51 @@
+Partial Class FrmMap
+    Inherits Form
+
+    Friend WithEvents ToolStripMap As ToolStrip
+    Friend WithEvents ToolStripButtonEdit As ToolStripButton
+    Friend WithEvents ToolStripButtonNewLane As ToolStripButton
+    Friend WithEvents ToolStripButtonOpen As ToolStripButton
+    Friend WithEvents ToolStripButtonSave As ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents TimerScanMap As Timer
+    Friend WithEvents ToolStripButtonRotate As ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents ToolStripButtonDelete As ToolStripButton
+    Friend WithEvents btnTest As Button
+    Friend WithEvents ToolStripButtonNewSignal As ToolStripButton
+    Friend WithEvents ContextMenuStripSignal As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItemSignalParams As ToolStripMenuItem
+    Friend WithEvents ToolStripButtonNewDetector As ToolStripButton
+    Friend WithEvents ToolTip1 As ToolTip
+    Friend WithEvents ToolStripButtonNewDivider As ToolStripButton
+    Friend WithEvents ToolStripButtonNewPaver As ToolStripButton
+    Friend WithEvents ToolStripButtonNewLabel As ToolStripButton
+    Friend WithEvents ToolStripButtonNewMap As ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As ToolStripSeparator
+    Friend WithEvents ToolStripButtonNewPhoto As ToolStripButton
+    Friend WithEvents ContextMenuStripDetector As ContextMenuStrip
+    Friend WithEvents ToolStripMenuItemDetectorParams As ToolStripMenuItem
+    Friend WithEvents MenuStripMap As MenuStrip
+    Friend WithEvents FileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FileToolStripMenuItemNewMap As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As ToolStripSeparator
+    Friend WithEvents FileToolStripMenuItemOpenMap As ToolStripMenuItem
+    Friend WithEvents FileToolStripMenuItemSaveMap As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As ToolStripSeparator
+    Friend WithEvents FileToolStripMenuItemCloseMap As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As ToolStripSeparator
+    Friend WithEvents Recent1MapToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Recent2MapToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Recent3MapToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Recent4MapToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Recent5MapToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents FileToolStripMenuItemEditMode As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As ToolStripSeparator
+    Friend WithEvents ToolStripButtonBring2Front As ToolStripButton
+    Friend WithEvents ToolStripButtonSend2Back As ToolStripButton
+    Friend WithEvents ToolStripButtonDuplicate As ToolStripButton
+    Friend WithEvents OpenMapAsOverlayToolStripMenuItem As ToolStripMenuItem
+End Class

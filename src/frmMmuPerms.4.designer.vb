@@ -1,0 +1,4 @@
+Partial Class frmMmuPerms
+    Inherits System.Windows.Forms.Form
+
+End Class
