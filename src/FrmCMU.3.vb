@@ -4,7 +4,6 @@ Partial Friend Class FrmCMU
     Inherits System.Windows.Forms.Form
 
 #Region "Globals"
-    Private Const cLsFlash As Integer = &H80
 
 #End Region
 

@@ -3,7 +3,6 @@ Partial Friend Class FrmCMU
 
 
 
-	Const cLsFlash As Integer = &H80
 
 	Public Sub AdjustSB1Timeout()
 

@@ -9,10 +9,6 @@ Partial Friend Class FrmCMU
     'CMU
 
 
-    ''' <summary>
-    ''' Compared with DatakeyBuffer(122) And &amp;H90, so it matches bit 7 set with bit 4 clear.
-    ''' </summary>
-    Private Const cLsFlash As Integer = 128
 
     'MMU2, 2/8/13
 

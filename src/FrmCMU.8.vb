@@ -5,13 +5,9 @@ Imports Microsoft.VisualBasic.PowerPacks
 Partial Friend Class FrmCMU
   Inherits System.Windows.Forms.Form
 
-  ''' <summary>
-  ''' Bit 7 of Command0(15) carries the LS flash request.
-  ''' </summary>
-  Private Const cLsFlash = &H80
 
 
-  Private Sub FrmCMU_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub FrmCMU_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
     Dim tc As Screen = Screen.FromControl(FrmMain.grpCuDirectControls)
 
@@ -74,7 +70,7 @@ Partial Friend Class FrmCMU
   ''' The position is saved here so the next load can restore it, and the main form's menu check is
   ''' cleared to match the closed window.
   ''' </summary>
-  Private Sub FrmCMU_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+  Private Sub FrmCMU_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     My.Settings.LastFrmCMULeft = Me.Left
     My.Settings.LastFrmCMUTop = Me.Top
     FrmMain.CMUStatusToolStripMenuItem.Checked = False

@@ -108,6 +108,22 @@ Partial Friend Class FrmCMU
         cClearance_GG = 13
         cLocalFlash = 18
         cWdtTimeout = 80
+
+        ' No fault: the reset value, which the status display reads as CommOK.
+        cNone = 0
+        CommOK = cNone
+        cType452Fault = 201
+        cType452LoadSwitchFault = 202
+        cSerialBus3 = 203
+        cConfigFailure = 204
+        cIO_Verification = 205
+        cType412_Es = 206
+        cType412_Ped = 207
+        cType412_logic = 208
+        cType412_LedFail = 209
+        cType412_all_off = 210
+        cLampStuckOn = 211
+        cType412_TestKey = 212
     End Enum
     ''' <summary>
     ''' No member has the value 0, so an unset value matches no mode.
@@ -191,7 +207,7 @@ Partial Friend Class FrmCMU
                             ' Data is placed by the page number echoed in response bytes 2 and 3
                             ' (low byte first), not by the loop counter. Each page fills 32 bytes,
                             ' so page 5 lands at 160..191 and 16 pages fill 0..&H1FF.
-                            DatakeyBuffer(i + (MonitorKeyFrame(2) + MonitorKeyFrame(3) * &H100) * 32) = MonitorKeyFrame(i + 4)
+                            ReadDatakeyBuffer(i + (MonitorKeyFrame(2) + MonitorKeyFrame(3) * &H100) * 32) = MonitorKeyFrame(i + 4)
                         Next
 
                     Case &H2

@@ -508,7 +508,7 @@ Partial Public Class FrmMain
         FrmCMU.TimerCMU.Enabled = True
         grpCuDirectControls.Focus()
     End Sub
-    Private Sub ITSCabinetToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ITSCabinetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ITSCabinetToolStripMenuItem.Click
         ITSCabinetToolStripMenuItem.Checked = True
         CabinetModel = CabinetType.ITS
         CabinetToolStripChecks(CabinetModel)
@@ -585,8 +585,8 @@ Partial Public Class FrmMain
 
         grpSiuDirectControls.Focus()
     End Sub
-    Private Sub ATCNYCDOTToolStripMenuItem_Click(sender As Object, e As EventArgs)
-
+    Private Sub ATCNYCDOTToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AtccNYCDOTToolStripMenuItem.Click
+        SelectCabinet(CabinetType.NYC, "ATCC NYCDOT", MonitorType.ATCCMU)
     End Sub
     ''' <summary>
     ''' Dragging moves the label and keeps its panel directly below it. For example, if the label is

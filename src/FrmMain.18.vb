@@ -460,52 +460,52 @@ Partial Public Class FrmMain
         ChkSIU5_CheckedChanged(3)
     End Sub
 
-    Private Sub ChkSIU5_30_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_30_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_30.CheckedChanged
         ChkSIU5_CheckedChanged(30)
 
     End Sub
 
-    Private Sub ChkSIU5_31_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_31_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_31.CheckedChanged
         ChkSIU5_CheckedChanged(31)
 
     End Sub
 
-    Private Sub ChkSIU5_32_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_32_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_32.CheckedChanged
         ChkSIU5_CheckedChanged(32)
 
     End Sub
 
-    Private Sub ChkSIU5_33_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_33_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_33.CheckedChanged
         ChkSIU5_CheckedChanged(33)
 
     End Sub
 
-    Private Sub ChkSIU5_34_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_34_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_34.CheckedChanged
         ChkSIU5_CheckedChanged(34)
 
     End Sub
 
-    Private Sub ChkSIU5_35_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_35_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_35.CheckedChanged
         ChkSIU5_CheckedChanged(35)
 
     End Sub
 
-    Private Sub ChkSIU5_36_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_36_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_36.CheckedChanged
         ChkSIU5_CheckedChanged(36)
 
     End Sub
 
-    Private Sub ChkSIU5_37_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_37_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_37.CheckedChanged
         ChkSIU5_CheckedChanged(37)
 
     End Sub
 
-    Private Sub ChkSIU5_38_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_38_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_38.CheckedChanged
         ChkSIU5_CheckedChanged(38)
 
     End Sub
 
-    Private Sub ChkSIU5_39_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_39_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_39.CheckedChanged
         ChkSIU5_CheckedChanged(39)
 
     End Sub
@@ -514,52 +514,52 @@ Partial Public Class FrmMain
         ChkSIU5_CheckedChanged(4)
     End Sub
 
-    Private Sub ChkSIU5_40_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_40_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_40.CheckedChanged
         ChkSIU5_CheckedChanged(40)
 
     End Sub
 
-    Private Sub ChkSIU5_41_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_41_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_41.CheckedChanged
         ChkSIU5_CheckedChanged(41)
 
     End Sub
 
-    Private Sub ChkSIU5_42_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_42_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_42.CheckedChanged
         ChkSIU5_CheckedChanged(42)
 
     End Sub
 
-    Private Sub ChkSIU5_43_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_43_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_43.CheckedChanged
         ChkSIU5_CheckedChanged(43)
 
     End Sub
 
-    Private Sub ChkSIU5_44_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_44_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_44.CheckedChanged
         ChkSIU5_CheckedChanged(44)
 
     End Sub
 
-    Private Sub ChkSIU5_45_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_45_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_45.CheckedChanged
         ChkSIU5_CheckedChanged(45)
 
     End Sub
 
-    Private Sub ChkSIU5_46_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_46_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_46.CheckedChanged
         ChkSIU5_CheckedChanged(46)
 
     End Sub
 
-    Private Sub ChkSIU5_47_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_47_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_47.CheckedChanged
         ChkSIU5_CheckedChanged(47)
 
     End Sub
 
-    Private Sub ChkSIU5_48_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_48_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_48.CheckedChanged
         ChkSIU5_CheckedChanged(48)
 
     End Sub
 
-    Private Sub ChkSIU5_49_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_49_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_49.CheckedChanged
         ChkSIU5_CheckedChanged(49)
 
     End Sub
@@ -568,22 +568,22 @@ Partial Public Class FrmMain
         ChkSIU5_CheckedChanged(5)
     End Sub
 
-    Private Sub ChkSIU5_50_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_50_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_50.CheckedChanged
         ChkSIU5_CheckedChanged(50)
 
     End Sub
 
-    Private Sub ChkSIU5_51_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_51_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_51.CheckedChanged
         ChkSIU5_CheckedChanged(51)
 
     End Sub
 
-    Private Sub ChkSIU5_52_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_52_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_52.CheckedChanged
         ChkSIU5_CheckedChanged(52)
 
     End Sub
 
-    Private Sub ChkSIU5_53_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub ChkSIU5_53_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU5_53.CheckedChanged
         ChkSIU5_CheckedChanged(53)
 
     End Sub
@@ -631,7 +631,7 @@ Partial Public Class FrmMain
 
 #End Region
 
-    Private Sub TeldaNexWebSiteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TeldaNexWebSiteToolStripMenuItem.Click
+    Private Sub TeldaNexWebSiteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SYLELIAServicesWebSiteToolStripMenuItem.Click
         Dim strUrl As String
         strUrl = "http://www.vendor.example/downloads/"
         Process.Start(strUrl)

@@ -8,7 +8,7 @@ Imports System.Runtime.InteropServices
 Partial Public Class FrmMap
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmMap_Load(sender As Object, e As EventArgs)
+    Private Sub FrmMap_Load(sender As Object, e As EventArgs) Handles Me.Load
         Dim activeScreen As Screen
         activeScreen = Screen.FromControl(FrmMain.grpSiuDirectControls)
         Dim iLeft As Double = activeScreen.Bounds.Left +
@@ -178,7 +178,7 @@ Partial Public Class FrmMap
             End If
         End If
     End Sub
-    Public Sub SelectItem(ByVal pnlIndex As Integer, ByVal itemRotate As Boolean, ByVal itemDuplicate As Boolean)
+    Public Sub SelectItem(ByVal pnlIndex As Integer, Optional ByVal itemRotate As Boolean = False, Optional ByVal itemDuplicate As Boolean = False)
         Dim pnlBIndex As Integer
         pnlCtlList(pnlIndex).BackColor = cSelectColor
         pnlCtlList(pnlIndex).Selected = True

@@ -41,7 +41,7 @@ Partial Public Class FrmMap
             Text = cFrmMapTitle
         End If
     End Sub
-    Private Sub FrmMap_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub FrmMap_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Dim pnl As BasePanel
 
         ' Delete, duplicate and select-all act only in edit mode. Outside edit mode the keys are

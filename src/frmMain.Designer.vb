@@ -88,7 +88,7 @@ Partial Class FrmMain
         Me.IOMapsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripSeparator()
         Me.ViewOperationManualToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TeldaNexWebSiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SYLELIAServicesWebSiteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CheckForUpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()

@@ -6,7 +6,7 @@ Partial Public Class frmMmuPerms
     ''' M-1 is clear. Boxes whose bit is set are not touched here, so they keep the Checked state
     ''' and colour the designer gave them.
     ''' </summary>
-    Private Sub FrmMmuPerms_Load(sender As Object, e As EventArgs)
+    Private Sub FrmMmuPerms_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         'position ourself relative to the owner form
         Dim ownerScreen As Screen = Screen.FromControl(FrmCMU.MenuStripCMU)
