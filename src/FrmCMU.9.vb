@@ -146,11 +146,6 @@ Partial Friend Class FrmCMU
     ' This section of code reads the CMU Datakeys from the Monitor Datakey Programmer
     '_______________________________________________________________________________________
     Private Sub ReadDatakeyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadDatakeyToolStripMenuItem.Click
-        Dim Pages As Integer
-        Dim Stop_Read As Boolean
-        ' Five bytes: the command, the page low byte and the page high byte, then two bytes beyond
-        ' the CRC length given below.
-        Dim Frame(4) As Byte
         Dim Request(2) As Byte
 
         ' DoWork polls this flag and stops reading once it is False, so it must only be True while
@@ -173,6 +168,20 @@ Partial Friend Class FrmCMU
                    + "Connect the Datakey Programmer USB port and try again.", vbCritical, "Datakey Read Error")
             Exit Sub
         End If
+
+        ReadDatakeyPages()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the 16 datakey pages from the programmer on the open MonitorKeySP port, validates the
+    ''' key and closes the port.
+    ''' </summary>
+    Public Sub ReadDatakeyPages()
+        Dim Pages As Integer
+        Dim Stop_Read As Boolean
+        ' Five bytes: the command, the page low byte and the page high byte, then two bytes beyond
+        ' the CRC length given below.
+        Dim Frame(4) As Byte
 
         ToolStripProgressBarMonitorKey.Visible = True
         ToolStripProgressBarMonitorKey.Value = 0
@@ -579,8 +588,9 @@ Stop_Read:
 
     Private Sub BtnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' Hiding keeps the default form instance, so its timers keep running and its state is kept
-        ' until it is shown again.
+        ' until it is shown again. The main form's menu check follows, as FrmCMU_FormClosing does.
         Me.Hide()
+        FrmMain.CMUStatusToolStripMenuItem.Checked = False
     End Sub
 
     Private Sub ConfigureLogicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigureLogicToolStripMenuItem.Click

@@ -678,16 +678,16 @@ Partial Public Class FrmMain
     Private Sub ChkRed28_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkRed28.CheckedChanged
         ChkCh_CheckedChanged(81)
     End Sub
-    Private Sub ChkRed29_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ChkRed29_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkRed29.CheckedChanged
         ChkCh_CheckedChanged(84)
     End Sub
-    Private Sub ChkRed30_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ChkRed30_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkRed30.CheckedChanged
         ChkCh_CheckedChanged(87)
     End Sub
-    Private Sub ChkRed31_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ChkRed31_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkRed31.CheckedChanged
         ChkCh_CheckedChanged(90)
     End Sub
-    Private Sub ChkRed32_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ChkRed32_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkRed32.CheckedChanged
         ChkCh_CheckedChanged(93)
     End Sub
 

@@ -272,7 +272,7 @@ Partial Public Class FrmMain
                                                 ReplayLog.Remove(ReplayLog(0))
                                             End If
                                         Else
-                                            SendCuResponse(Response10_PM)
+                                            SendCuResponse(Response12_PM)
                                         End If
                                     Else
                                         DebugRTS(DebugTypes.Low)
@@ -1351,6 +1351,7 @@ Partial Public Class FrmMain
                                 'MLOO
                                 Case &H3A
                                     If (UBound(R) = &H2) Then
+                                        Response58(0) = Max
                                         SendCuResponse(Response58)
                                         ' A zero in byte 3 is sent only once; after that first
                                         ' send it becomes 1 for every later reply.
@@ -1365,6 +1366,7 @@ Partial Public Class FrmMain
                                 'MVP
                                 Case &H3B
                                     If (UBound(R) = &H2) Then
+                                        Response59(0) = Max
                                         SendCuResponse(Response59)
                                     Else
                                         DebugRTS(DebugTypes.Low)

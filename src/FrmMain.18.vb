@@ -76,11 +76,11 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub ChkSIU4_3_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU4_3.CheckedChanged
-        ChkSIU4_CheckedChanged(4)
+        ChkSIU4_CheckedChanged(3)
     End Sub
 
     Private Sub ChkSIU4_4_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU4_4.CheckedChanged
-        ChkSIU4_CheckedChanged(0)
+        ChkSIU4_CheckedChanged(4)
     End Sub
 
     Private Sub ChkSIU4_5_CheckedChanged(sender As Object, e As EventArgs) Handles chkSIU4_5.CheckedChanged
@@ -268,87 +268,87 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Sub ChkSIU4_43_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_43.CheckStateChanged
+    Private Sub ChkSIU4_43_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_43.CheckedChanged
         ChkSIU4_CheckedChanged(43)
 
     End Sub
 
-    Private Sub ChkSIU4_44_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_44.CheckStateChanged
+    Private Sub ChkSIU4_44_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_44.CheckedChanged
         ChkSIU4_CheckedChanged(44)
 
     End Sub
 
-    Private Sub ChkSIU4_45_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_45.CheckStateChanged
+    Private Sub ChkSIU4_45_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_45.CheckedChanged
         ChkSIU4_CheckedChanged(45)
 
     End Sub
 
-    Private Sub ChkSIU4_46_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_46.CheckStateChanged
+    Private Sub ChkSIU4_46_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_46.CheckedChanged
         ChkSIU4_CheckedChanged(46)
 
     End Sub
 
-    Private Sub ChkSIU4_47_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_47.CheckStateChanged
+    Private Sub ChkSIU4_47_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_47.CheckedChanged
         ChkSIU4_CheckedChanged(47)
 
     End Sub
 
-    Private Sub ChkSIU4_48_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_48.CheckStateChanged
+    Private Sub ChkSIU4_48_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_48.CheckedChanged
         ChkSIU4_CheckedChanged(48)
 
     End Sub
 
-    Private Sub ChkSIU4_49_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_49.CheckStateChanged
+    Private Sub ChkSIU4_49_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_49.CheckedChanged
         ChkSIU4_CheckedChanged(49)
 
     End Sub
 
-    Private Sub ChkSIU4_50_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_50.CheckStateChanged
+    Private Sub ChkSIU4_50_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_50.CheckedChanged
         ChkSIU4_CheckedChanged(50)
 
     End Sub
 
-    Private Sub ChkSIU4_51_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_51.CheckStateChanged
+    Private Sub ChkSIU4_51_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_51.CheckedChanged
         ChkSIU4_CheckedChanged(51)
 
     End Sub
 
-    Private Sub ChkSIU4_52_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_52.CheckStateChanged
+    Private Sub ChkSIU4_52_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_52.CheckedChanged
         ChkSIU4_CheckedChanged(52)
 
     End Sub
 
-    Private Sub ChkSIU4_53_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_53.CheckStateChanged
+    Private Sub ChkSIU4_53_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_53.CheckedChanged
         ChkSIU4_CheckedChanged(53)
 
     End Sub
 
-    Private Sub ChkSIU4_54_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_54.CheckStateChanged
+    Private Sub ChkSIU4_54_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_54.CheckedChanged
         ChkSIU4_CheckedChanged(54)
 
     End Sub
 
-    Private Sub ChkSIU4_55_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_55.CheckStateChanged
+    Private Sub ChkSIU4_55_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_55.CheckedChanged
         ChkSIU4_CheckedChanged(55)
 
     End Sub
 
-    Private Sub ChkSIU4_56_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_56.CheckStateChanged
+    Private Sub ChkSIU4_56_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_56.CheckedChanged
         ChkSIU4_CheckedChanged(56)
 
     End Sub
 
-    Private Sub ChkSIU4_57_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_57.CheckStateChanged
+    Private Sub ChkSIU4_57_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_57.CheckedChanged
         ChkSIU4_CheckedChanged(57)
 
     End Sub
 
-    Private Sub ChkSIU4_58_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_58.CheckStateChanged
+    Private Sub ChkSIU4_58_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_58.CheckedChanged
         ChkSIU4_CheckedChanged(58)
 
     End Sub
 
-    Private Sub ChkSIU4_59_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_59.CheckStateChanged
+    Private Sub ChkSIU4_59_CheckStateChanged(sender As Object, e As EventArgs) Handles chkSIU4_59.CheckedChanged
         ChkSIU4_CheckedChanged(59)
 
     End Sub

@@ -66,6 +66,7 @@ Partial Public Class FrmMain
             Me.Top = screens(0).WorkingArea.Top
         End If
 
+        LayoutBius()
         PlaceUnit(lblInputSiu1, pnlInputSiu1, My.Settings.LastSIU1Top, My.Settings.LastSIU1Left)
         PlaceUnit(lblInputSiu2, pnlInputSiu2, My.Settings.LastSIU2Top, My.Settings.LastSIU2Left)
         PlaceUnit(lblInputSiu3, pnlInputSiu3, My.Settings.LastSIU3Top, My.Settings.LastSIU3Left)

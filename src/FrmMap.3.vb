@@ -420,7 +420,7 @@ Partial Public Class FrmMap
                 .Left = 0
                 .Width = panel.Width
                 .Height = panel.Height
-                .Text = panel.Text
+                .Text = panel.LabelText
                 .Font = New Font("Microsoft Sans Serif, 8.25pt", newFontSize, FontStyle.Regular)
                 .ForeColor = Me.cLabeltextColor
                 ' With AutoSize the label's width follows its text, and the panel width below is

@@ -21,6 +21,7 @@ Partial Public Class FrmMap
         Me.Location = New Point(iLeft, iTop)
 
         sInitialMapData = cInitialMapData
+        MapCabinetModel = CabinetModel 'a map not read from a file is of the project's type
 
         Me.BringToFront()
 
@@ -151,6 +152,7 @@ Partial Public Class FrmMap
             Recent5MapToolStripMenuItem.Enabled = True
             toolTipDetector.Active = True
             TimerScanMap.Enabled = False
+            TimerScanMap_Tick(Me, Nothing) 'clears the detector calls
 
             'Stop the lamp timers
 
@@ -180,14 +182,15 @@ Partial Public Class FrmMap
     End Sub
     Public Sub SelectItem(ByVal pnlIndex As Integer, Optional ByVal itemRotate As Boolean = False, Optional ByVal itemDuplicate As Boolean = False)
         Dim pnlBIndex As Integer
+        If pnlCtlList(pnlIndex).Selected Then Exit Sub
         pnlCtlList(pnlIndex).BackColor = cSelectColor
         pnlCtlList(pnlIndex).Selected = True
         pnlBIndex = GetPnlBIndex(pnlCtlList(pnlIndex).Tag)
 
         ' The base panel shrinks inside its outer panel so a strip of the selection color shows
         ' around it. Most items get 4 pixels on each side, dividers get 4 at the ends and 1 along
-        ' the sides, and detectors get no frame. Deselecting must undo these exact amounts, and
-        ' selecting an item twice shrinks it twice.
+        ' the sides, and detectors get no frame. Deselecting must undo these exact amounts, so an
+        ' item already selected is left as it is.
         Select Case Mid(pnlCtlList(pnlIndex).Name, 1, pnlCtlList(pnlIndex).Name.IndexOf("_"))
             Case "pnlDetector"
             Case "pnlDivider"
@@ -353,8 +356,11 @@ Partial Public Class FrmMap
             pnlCtlList(pnlCtlIndex).Top += RoundGrid(pnlCtlList(pnlCtlIndex).Top)
             pnlCtlList(pnlCtlIndex).Left += RoundGrid(pnlCtlList(pnlCtlIndex).Left)
 
-            pnlBCtlList(pnlBIndex).Width = pnlCtlList(pnlCtlIndex).Width - 8
-            pnlBCtlList(pnlBIndex).Height = pnlCtlList(pnlCtlIndex).Height - 8
+            ' A divider's frame is 1 pixel across it (SelectItem), a lane's 4 pixels all round.
+            Dim Across As Integer = If(pnlCtlList(pnlCtlIndex).Name.StartsWith("pnlDivider_"), 2, 8)
+            Dim EastWest As Boolean = pnlCtlList(pnlCtlIndex).Direction = BasePanel.DirectionTypes.East Or pnlCtlList(pnlCtlIndex).Direction = BasePanel.DirectionTypes.West
+            pnlBCtlList(pnlBIndex).Width = pnlCtlList(pnlCtlIndex).Width - If(EastWest, 8, Across)
+            pnlBCtlList(pnlBIndex).Height = pnlCtlList(pnlCtlIndex).Height - If(EastWest, Across, 8)
 
             ' East and South pin the picture to the right or bottom edge of the base after its
             ' size changes. North and West leave it where it is.

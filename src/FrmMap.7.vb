@@ -108,6 +108,7 @@ Partial Public Class FrmMap
             My.Computer.FileSystem.WriteAllText(FrmMain.SaveFileDialog1.FileName, strData, False)
             Text = "DRADETO CyberCabinet     " & FrmMain.SaveFileDialog1.FileName 'include new saved name
             MapFileName = FrmMain.SaveFileDialog1.FileName
+            RecentFilename(MapFileName, "Add")
         End If
     End Sub
     Private Sub PedToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)

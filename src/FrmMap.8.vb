@@ -37,6 +37,7 @@ Partial Public Class FrmMap
             ' A new map starts from the initial map data with no file name. The title drops any
             ' file name too.
             sInitialMapData = cInitialMapData
+            MapCabinetModel = CabinetModel 'a map not read from a file is of the project's type
             MapFileName = ""
             Text = cFrmMapTitle
         End If

@@ -602,4 +602,121 @@ Partial Public Class FrmMap
         Next
     End Sub
 
+    Private Sub ToolStripButtonNewLane_Click(sender As Object, e As EventArgs) Handles ToolStripButtonNewLane.Click
+        NewLane(0, 0, 0, 0, BasePanel.DirectionTypes.West)
+    End Sub
+
+    ''' <summary>
+    ''' Asks FrmMapDetector for the detector's new values; the dialog adds the new detector at the
+    ''' old one's place, and the old one is deleted here.
+    ''' </summary>
+    Private Sub ModifyDetectorParametersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ModifyDetectorParametersToolStripMenuItem.Click
+        Dim Index As Integer = GetPnlIndex(ContextMenuStripDetector.SourceControl.Tag)
+        FrmMapDetectorsNew = False
+        FrmMapDetectorsPanel = pnlCtlList(Index)
+        If FrmMapDetector.ShowDialog = DialogResult.Cancel Then Exit Sub
+        DeselectAll()
+        SelectItem(Index)
+        ToolStripButtonDelete_Click(Me, Nothing)
+    End Sub
+
+#Region "Run mode"
+    ''' <summary>
+    ''' Run mode scan: each signal head shows its channels' outputs, and each detector's call goes
+    ''' to its SIU/BIU input (the CallSIU/CallBiu arrays, which the input lamps and the frames to
+    ''' the controller carry). A checked detector calls; a Volume/Occupancy one only while its
+    ''' VOtimer output is on. In edit mode no detector calls.
+    ''' </summary>
+    Private Sub TimerScanMap_Tick(sender As Object, e As EventArgs) Handles TimerScanMap.Tick
+        'Clear first, so that detectors sharing an input add up
+        For Each pnl As BasePanel In pnlCtlList
+            If pnl.Name.StartsWith("pnlDetector_") Then SetDetectorCall(pnl, False)
+        Next
+        For Each pnl As BasePanel In pnlCtlList
+            Select Case Mid(pnl.Name, 1, pnl.Name.IndexOf("_"))
+                Case "pnlDetector"
+                    If Not EditMode AndAlso chkCtlList(GetChkIndex(pnl.Tag)).Checked AndAlso
+                        (pnl.Volume = 0 OrElse tmrCtlList(GetTmrIndex(pnl.Tag)).Output) Then SetDetectorCall(pnl, True)
+                Case "pnlSection1", "pnlSection2", "pnlSection3", "pnlSection4"
+                    'Lit picture k lies over off picture k + n: hiding it shows the section dark
+                    Dim PicIndex As Integer = GetPicIndex(pnl.Tag)
+                    Dim Lamps() As Boolean = SectionLamps(pnl)
+                    For k As Integer = 0 To Lamps.Length - 1
+                        picCtlList(PicIndex + k).Visible = Lamps(k)
+                    Next
+            End Select
+        Next
+    End Sub
+
+    ''' <summary>Lit state of each section of a head, top first, from its face and channels.</summary>
+    Private Function SectionLamps(ByVal pnl As BasePanel) As Boolean()
+        Dim Ch As Integer = pnl.Channel
+        Select Case pnl.FaceType
+            Case SignalType.cFyaLOlp, SignalType.cFyaROlp, SignalType.cFyaProtLeftModeGH
+                'Red, yellow and flashing yellow arrow of the OLP channel, green arrow of the GA channel
+                Return {ChannelOn(pnl.ChannelOLP, 0), ChannelOn(pnl.ChannelOLP, 1), ChannelOn(pnl.ChannelOLP, 2), ChannelOn(pnl.ChannelGA, 2)}
+            Case SignalType.cPPLT, SignalType.cPPRT
+                Return {ChannelOn(Ch, 1), ChannelOn(Ch, 2)}
+            Case SignalType.cPed, SignalType.cTransit2
+                'Don't walk on red and on the clearance (yellow), walk on green
+                Return {ChannelOn(Ch, 0) Or ChannelOn(Ch, 1), ChannelOn(Ch, 2)}
+            Case SignalType.cBeaconRdriver : Return {ChannelOn(Ch, 0)}
+            Case SignalType.cBeaconYdriver : Return {ChannelOn(Ch, 1)}
+            Case SignalType.cBeaconGdriver : Return {ChannelOn(Ch, 2)}
+            Case SignalType.cBeaconRYdriver : Return {ChannelOn(Ch, 0) Or ChannelOn(Ch, 1)}
+            Case SignalType.cBeaconRGdriver : Return {ChannelOn(Ch, 0) Or ChannelOn(Ch, 2)}
+            Case SignalType.cBeaconYGdriver : Return {ChannelOn(Ch, 1) Or ChannelOn(Ch, 2)}
+            Case SignalType.cBeaconRYGdriver : Return {ChannelOn(Ch, 0) Or ChannelOn(Ch, 1) Or ChannelOn(Ch, 2)}
+            Case Else
+                Return {ChannelOn(Ch, 0), ChannelOn(Ch, 1), ChannelOn(Ch, 2)}
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Output Colour (0 red, 1 yellow, 2 green) of channel Ch (from 1) is on, by the monitor's rule
+    ''' (FrmCMU.7.vb): its off picture on the main window hidden or its forcing box checked. Off while
+    ''' its output SIU (channels 1-16: SIU 1, 17-32: SIU 2) is not enabled, as its pictures then are hidden.
+    ''' </summary>
+    Private Function ChannelOn(ByVal Ch As Integer, ByVal Colour As Integer) As Boolean
+        Dim i As Integer = (Ch - 1) * 3 + Colour
+        If CabinetModel = CabinetType.TS2 Then
+            Return i >= 0 AndAlso i <= UBound(TfSignalOff) AndAlso (Not TfSignalOff(i).Visible Or chkTfBiuCh(i).Checked)
+        End If
+        Return i >= 0 AndAlso i <= UBound(SignalOff) AndAlso FrmMain.SiuAddressEnabled(If(i < 48, 1, 3)) AndAlso (Not SignalOff(i).Visible Or chkSiuCh(i).Checked)
+    End Function
+
+    ''' <summary>Sets the call on a detector's input: TS2 BIU (TFBIU 1-4, DETBIU 9-12) or input SIU/FIO 1-5.</summary>
+    Private Sub SetDetectorCall(ByVal pnl As BasePanel, ByVal bCall As Boolean)
+        Dim Calls() As Boolean = Nothing
+        If CabinetModel = CabinetType.TS2 Then
+            Select Case pnl.SiuAssignment
+                Case BasePanel.SiuTypes.SiuInput1 : Calls = CallBiu1
+                Case BasePanel.SiuTypes.SiuInput2 : Calls = CallBiu2
+                Case BasePanel.SiuTypes.SiuInput3 : Calls = CallBiu3
+                Case BasePanel.SiuTypes.SiuInput4 : Calls = CallBiu4
+                Case BasePanel.SiuTypes.SiuInput9 : Calls = CallBiu9
+                Case BasePanel.SiuTypes.SiuInput10 : Calls = CallBiu10
+                Case BasePanel.SiuTypes.SiuInput11 : Calls = CallBiu11
+                Case BasePanel.SiuTypes.SiuInput12 : Calls = CallBiu12
+            End Select
+        Else
+            Select Case pnl.SiuAssignment
+                Case BasePanel.SiuTypes.SiuInput1 : Calls = CallSIU1
+                Case BasePanel.SiuTypes.SiuInput2 : Calls = CallSIU2
+                Case BasePanel.SiuTypes.SiuInput3 : Calls = CallSIU3
+                Case BasePanel.SiuTypes.SiuInput4 : Calls = CallSIU4
+                Case BasePanel.SiuTypes.SiuInput5 : Calls = CallSIU5
+            End Select
+        End If
+        'A DETBIU has 4 opto inputs (16-19); the dialog offers up to Opto-20
+        If Calls IsNot Nothing AndAlso pnl.SiuInput <= UBound(Calls) Then Calls(pnl.SiuInput) = bCall
+    End Sub
+
+    ''' <summary>Closing the map ends run mode, so no detector call stays on, and clears View > Map View.</summary>
+    Private Sub FrmMap_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If Not EditMode Then ToolStripButtonEdit_Click(Me, Nothing)
+        FrmMain.MapViewToolStripMenuItem.Checked = False
+    End Sub
+#End Region
+
 End Class

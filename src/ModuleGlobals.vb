@@ -263,6 +263,7 @@ Public Module ModuleGlobals
     Public Response11 As Byte() = NewFrame(&H1, &H8B, 7)
     Public Response11_PM As Byte() = NewFrame(&H1, &H8B, 7)
     Public Response12 As Byte() = NewFrame(&H2, &H8C, 7)
+    Public Response12_PM As Byte() = NewFrame(&H2, &H8C, 7)
     Public Response13 As Byte() = NewFrame(&H3, &H8D, 7)
     Public Response13_PM As Byte() = NewFrame(&H3, &H8D, 7)
     Public Response20 As Byte() = NewFrame(&H8, &H94, 38)
