@@ -286,7 +286,7 @@ Stop_Read:
 
         End Try
 
-        TimerMonitorKeyRxTimeout.Enabled = False
+        Invoke(New MethodInvoker(Sub() TimerMonitorKeyRxTimeout.Enabled = False))
         ' On timeout the buffer shrinks to the bytes received; with none received it becomes empty
         ' (UBound -1).
         If MonitorkeyRxTimeout Then ReDim Preserve OutBuffer(0 To TotalBytesRead - 1)  ' clean buffer 

@@ -141,8 +141,8 @@ Partial Public Class FrmMain
             ReDim Preserve tempBuffer(0 To Count - 1)
         End Try
 
-        ' Receiving has finished here, so the timeout timer is stopped.
-        TimerRxTimeout.Enabled = False
+        ' Receiving has finished here, so the timeout timer is stopped, on the UI thread that owns it.
+        Invoke(New MethodInvoker(Sub() TimerRxTimeout.Enabled = False))
         If RxTimeout Then
             ' On timeout, trim to the bytes actually received. RunWorkerCompleted treats any
             ' result shorter than two bytes as no response.

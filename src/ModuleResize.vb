@@ -106,11 +106,43 @@ Module ModuleResize
         If (code <> -1) Then
             ' Mouse capture from the control's own mouse-down must be released first, or Windows
             ' cannot take over the drag.
-            Call ReleaseCapture()
-            ' lParam would carry the click position; 0 is passed, and the sizing loop follows the
-            ' live cursor.
-            Dim x = SendMessage(target.Handle, WM_NCLBUTTONDOWN, code, 0)
+            Try
+                Call ReleaseCapture()
+                ' lParam would carry the click position; 0 is passed, and the sizing loop follows the
+                ' live cursor.
+                Dim x = SendMessage(target.Handle, WM_NCLBUTTONDOWN, code, 0)
+            Catch ex As Exception When TypeOf ex Is EntryPointNotFoundException OrElse TypeOf ex Is DllNotFoundException
+                FollowCursor(target, direction)
+            End Try
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Where user32 is missing (Mono), the same sizing loop runs here: the chosen edges follow the
+    ''' cursor until the left button is released.
+    ''' </summary>
+    Private Sub FollowCursor(target As Control, direction As ResizeDirection)
+        Dim start As Point = Cursor.Position
+        Dim b As Rectangle = target.Bounds
+        Do While Control.MouseButtons = MouseButtons.Left
+            Application.DoEvents()
+            Dim dx As Integer = Cursor.Position.X - start.X
+            Dim dy As Integer = Cursor.Position.Y - start.Y
+            Dim r As Rectangle = b
+            Select Case direction
+                Case ResizeDirection.Left, ResizeDirection.TopLeft, ResizeDirection.BottomLeft
+                    r.X += dx : r.Width -= dx
+                Case ResizeDirection.Right, ResizeDirection.TopRight, ResizeDirection.BottomRight
+                    r.Width += dx
+            End Select
+            Select Case direction
+                Case ResizeDirection.Top, ResizeDirection.TopLeft, ResizeDirection.TopRight
+                    r.Y += dy : r.Height -= dy
+                Case ResizeDirection.Bottom, ResizeDirection.BottomLeft, ResizeDirection.BottomRight
+                    r.Height += dy
+            End Select
+            If r.Width >= cGrabWidth AndAlso r.Height >= cGrabWidth Then target.Bounds = r
+        Loop
     End Sub
 
     ''' <summary>

@@ -28,7 +28,8 @@ Public Class FrmMainTests
                      .LastSIU2Left = 40
                      .LastRecent1ToolStripMenuItem = sRecent
                  End With
-                 ' Load runs as at a start of the program.
+                 ' Load runs as at a start of the program, with the window not scrolled.
+                 Main.AutoScrollPosition = Point.Empty
                  GetType(Form).GetMethod("OnLoad", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Main, {EventArgs.Empty})
                  CyberCabinet.My.Forms.FrmSplash.Hide()
 
@@ -80,6 +81,8 @@ Public Class FrmMainTests
                  Main.AtccStandardToolStripMenuItem.PerformClick()
                  Main.InputSIU3ToolStripMenuItem1.PerformClick()
                  txtCh(0).Text = "Main St"
+                 ' No datakey: opening one reports it in a message box.
+                 fDatakeyFileName = ""
                  Dim sProject As String = ""
                  Main.GenerateProjectFile(sProject)
                  File.WriteAllText(sFile, sProject)

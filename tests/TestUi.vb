@@ -18,6 +18,7 @@ Public Module TestUi
                                  _invoker = New Control()
                                  _invoker.CreateControl()
                                  Dim h = _invoker.Handle
+                                 AddHandler Application.ThreadException, Sub(s, e) Console.Error.WriteLine(e.Exception)
                                  _ready.Set()
                                  Application.Run()
                              End Sub)
