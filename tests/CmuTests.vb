@@ -20,40 +20,6 @@ Public Class CmuTests
     End Function
 
     ''' <summary>
-    ''' Runs the action on the UI thread and answers the modal boxes it raises (as a user clicking
-    ''' them): message boxes are closed and their texts returned; a file dialog of FrmMain gets
-    ''' FileName typed in and confirmed.
-    ''' </summary>
-    Private Shared Function Answering(action As Action, Optional FileName As String = Nothing) As List(Of String)
-        Const Flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-        Dim Texts As New List(Of String)
-        OnUi(Sub()
-                 Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-                 AddHandler t.Tick, Sub()
-                                        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                            If f.GetType().Name = "MessageBoxForm" Then
-                                                Texts.Add(CStr(f.GetType().GetField("msgbox_text", Flags).GetValue(f)))
-                                                f.Close()
-                                            End If
-                                            For Each fd As FileDialog In {Main().OpenFileDialog1, Main().SaveFileDialog1}
-                                                If GetType(CommonDialog).GetField("form", Flags).GetValue(fd) Is f AndAlso f.Visible Then
-                                                    CType(GetType(FileDialog).GetField("fileNameComboBox", Flags).GetValue(fd), ComboBox).Text = FileName
-                                                    CType(GetType(FileDialog).GetField("openSaveButton", Flags).GetValue(fd), Button).PerformClick()
-                                                End If
-                                            Next
-                                        Next
-                                    End Sub
-                 t.Start()
-                 Try
-                     action()
-                 Finally
-                     t.Dispose()
-                 End Try
-             End Sub)
-        Return Texts
-    End Function
-
-    ''' <summary>
     ''' A 512-byte ATC datakey (format &amp;H20): every pair permissive except channels 1 and 2
     ''' (bit 0 of byte 1 clear), all 32 channels monitored (bytes 241-244), 2 s minimum flash, CRC in
     ''' bytes 510-511.

@@ -28,19 +28,25 @@ Public Class FrmMainTests
                      .LastSIU2Left = 40
                      .LastRecent1ToolStripMenuItem = sRecent
                  End With
-                 ' Load runs as at a start of the program, with the window not scrolled.
+                 ' Load runs as at a start of the program, with the window not scrolled (the shown
+                 ' window would scroll while Load moves and hides its units).
                  Main.AutoScrollPosition = Point.Empty
-                 GetType(Form).GetMethod("OnLoad", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Main, {EventArgs.Empty})
-                 CyberCabinet.My.Forms.FrmSplash.Hide()
+                 Main.AutoScroll = False
+                 Try
+                     GetType(Form).GetMethod("OnLoad", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Main, {EventArgs.Empty})
+                     CyberCabinet.My.Forms.FrmSplash.Hide()
 
-                 Assert.Equal(CabinetType.TS2, CabinetModel)
-                 Assert.Equal("Cabinet Type = NEMA TS-2", Main.ToolStripStatusCabinetType.Text)
-                 Assert.True(Main.TFBIU1ToolStripMenuItem.Checked)
-                 Assert.True(Main.CUDirectToolStripMenuItem.Checked)
-                 Assert.Equal(New Point(40, 300), Main.lblInputSiu2.Location)
-                 Assert.Equal(300 + Main.lblInputSiu2.Height, Main.pnlInputSiu2.Top)
-                 Assert.True(Main.Recent1ToolStripMenuItem.Available)
-                 Assert.Equal(sRecent, Main.Recent1ToolStripMenuItem.Text)
+                     Assert.Equal(CabinetType.TS2, CabinetModel)
+                     Assert.Equal("Cabinet Type = NEMA TS-2", Main.ToolStripStatusCabinetType.Text)
+                     Assert.True(Main.TFBIU1ToolStripMenuItem.Checked)
+                     Assert.True(Main.CUDirectToolStripMenuItem.Checked)
+                     Assert.Equal(New Point(40, 300), Main.lblInputSiu2.Location)
+                     Assert.Equal(300 + Main.lblInputSiu2.Height, Main.pnlInputSiu2.Top)
+                     Assert.True(Main.Recent1ToolStripMenuItem.Available)
+                     Assert.Equal(sRecent, Main.Recent1ToolStripMenuItem.Text)
+                 Finally
+                     Main.AutoScroll = True
+                 End Try
              End Sub)
     End Sub
 
