@@ -117,6 +117,8 @@ Public Class CmuTests
         Assert.Equal("CONFLICT", OnUi(Function() Cmu().txtFault.Text))
         Assert.Equal(cFaultcolor, OnUi(Function() Cmu().lblCh2.BackColor))
         Assert.Equal(&H3UL, OnUi(Function() CmuFaultLog.Single().FaultStatus))
+        ' SetFault plays clunk.wav from the program's folder; a sound that can't be loaded ends the program.
+        Call New System.Media.SoundPlayer(Path.Combine(Path.GetDirectoryName(New Uri(GetType(FrmCMU).Assembly.CodeBase).LocalPath), "clunk.wav")).Load()
 
         OnUi(Sub()
                  Main().chkGrn2.Checked = False
