@@ -198,6 +198,7 @@ Partial Public Class FrmMain
         If SynccomRev >> 16 <> 1 Then
             MessageBox.Show("The HDLC Interface Module does not report the proper license code (0x" & Convert.ToString(Hex(SynccomRev)) & ")." & vbCrLf & vbCrLf & "Please contact Northwind Controls Inc.", "License Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Application.Exit()
+            Exit Sub
         End If
 
         ' The purge comes after the registers are written, so buffered data from before the

@@ -129,6 +129,29 @@ Public Class CuDirectTests
         Assert.Null(Poll(p, Frame(4, &H34, 3), 600))   ' address 4 is never enabled
     End Sub
 
+    ''' <summary>
+    ''' Connect USB with the card that fails the licence check, the project modified and the closing
+    ''' prompt answered Cancel: the program stays, but the card is not set up.
+    ''' </summary>
+    <Fact>
+    Public Sub RefusedCardStaysUnusedWhenClosingIsCancelled()
+        StartProgram()
+        Handler("ATCCStandardToolStripMenuItem_Click")
+        Handler("CuDirectToolStripMenuItem_Click")
+        OnUi(Sub()
+                 Dim f = CyberCabinet.My.Forms.FrmMain
+                 UsbConnected = False
+                 f.btnPollCuControl.Enabled = False
+                 f.ToolStripStatusCommPort.Text = ""
+                 GetType(FrmMain).GetField("sInitialProjectData", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, "*PROGRAM")
+             End Sub)
+        Dim Boxes = Answering(Sub() Handler("ComPortToolStripMenuItem_Click"))
+        Assert.Equal(2, Boxes.Count)
+        Assert.StartsWith("This Project has been modified", Boxes(1))
+        Assert.False(OnUi(Function() CyberCabinet.My.Forms.FrmMain.btnPollCuControl.Enabled))
+        Assert.DoesNotContain("USB", OnUi(Function() CyberCabinet.My.Forms.FrmMain.ToolStripStatusCommPort.Text))
+    End Sub
+
     ''' <summary>A frame built from the lamps equals the frame that painted them (inputs 0-59 from byte 3).</summary>
     <Fact>
     Public Sub FrameBuildersPackTheLampsThePaintersLit()
