@@ -438,7 +438,7 @@ Partial Public Class FrmMain
 
         lblOutputSiu2.Visible = False
         pnlOutputSIU2.Visible = False
-        My.Settings.LastSIU1OutEnable = False
+        My.Settings.LastSIU2OutEnable = False
         'SIU1
         SetOuputDeviceView(SiuDevice.SiuOutput1, My.Settings.LastSiu1MiscView)
 

@@ -634,7 +634,7 @@ Partial Public Class FrmMain
     Private Sub TeldaNexWebSiteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SYLELIAServicesWebSiteToolStripMenuItem.Click
         Dim strUrl As String
         strUrl = "http://www.vendor.example/downloads/"
-        Process.Start(strUrl)
+        StartWithSystem(strUrl, "Web Site")
 
     End Sub
     Private Sub BtnClearCuSerialLog_Click(sender As Object, e As EventArgs) Handles btnClearCuSerialLog.Click
@@ -655,7 +655,7 @@ Partial Public Class FrmMain
     Private Sub CheckForUpdatesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
         Dim strUrl As String
         strUrl = "http://www.vendor.example/downloads/"
-        Process.Start(strUrl)
+        StartWithSystem(strUrl, "Check for Updates")
 
     End Sub
 

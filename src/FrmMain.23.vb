@@ -109,10 +109,22 @@ Partial Public Class FrmMain
         ' The code names no manual file: a PDF of this name is expected beside the program.
         Dim sManual As String = Path.Combine(Application.StartupPath, "Operation Manual.pdf")
         If File.Exists(sManual) Then
-            Process.Start(sManual)
+            StartWithSystem(sManual, "View Operation Manual")
         Else
             MessageBox.Show("The file '" & sManual & "' was not found.", "View Operation Manual", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Hands a page or a file to the system's browser or viewer; where none opens it, says so and
+    ''' goes on.
+    ''' </summary>
+    Private Sub StartWithSystem(ByVal sTarget As String, ByVal sTitle As String)
+        Try
+            Process.Start(sTarget)
+        Catch ex As System.ComponentModel.Win32Exception
+            MessageBox.Show("'" & sTarget & "' could not be opened: " & ex.Message, sTitle, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End Try
     End Sub
 
     Private Sub BtnDisplayCuSerialLog_Click(sender As Object, e As EventArgs) Handles btnDisplayCuSerialLog.Click

@@ -50,6 +50,26 @@ Public Class FrmMainTests
              End Sub)
     End Sub
 
+    ''' <summary>Settings never set are saved (as at exit) and read back at the next start as their defaults.</summary>
+    <Fact>
+    Public Sub SettingLeftAtItsDefaultKeepsItThroughSaveAndReload()
+        Dim Saved As New CyberCabinet.My.MySettings()
+        Assert.Equal("Recent-5", Saved.LastRecent5ToolStripMenuItem) ' read at the start, as Load does
+        Saved.Save()
+        Dim Reloaded As New CyberCabinet.My.MySettings()
+        Assert.Equal("Recent-5", Reloaded.LastRecent5ToolStripMenuItem)
+        Assert.True(Reloaded.LastBackgroundMode)
+    End Sub
+
+    ''' <summary>Help > Check for Updates where no browser takes the page: a box names it and the program goes on.</summary>
+    <Fact>
+    Public Sub UpdatePageNoBrowserOpensIsNamedInABox()
+        StartProgram()
+        Dim Boxes = Answering(Sub() Main.CheckForUpdatesToolStripMenuItem.PerformClick())
+        Assert.Contains("http://www.vendor.example/downloads/", Boxes.Single())
+        Assert.True(OnUi(Function() Main.Visible))
+    End Sub
+
     <Fact>
     Public Sub CabinetTypeSetsModelMonitorAndUnitsAndPanelsHide()
         StartProgram()

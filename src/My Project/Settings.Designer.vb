@@ -1072,6 +1072,14 @@ Namespace My
                 Me("LastTx485Mode") = value
             End Set
         End Property
+
+        'Mono's settings provider writes a value that was never set (its default included) as an
+        'empty one; each value is set to itself first, so that it is written as it reads.
+        Private Sub MySettings_SettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs) Handles MyBase.SettingsSaving
+            For Each Value As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                Value.PropertyValue = Value.PropertyValue
+            Next
+        End Sub
     End Class
 End Namespace
 
