@@ -642,7 +642,7 @@ Partial Public Class FrmMain
         SerialLog2.Clear()
     End Sub
 
-    Public Sub CaptureNewTraceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CaptureNewTraceToolStripMenuItem.Click
+    Public Sub CaptureNewTraceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CaptureNewTraceToolStripMenuItem.Click, btnDisplayCuSerialLog.Click, btnDisplaySiuSerialLog.Click
         FrmLog.Show()
         FrmLog.BringToFront()
         FrmLog.BtnRecaptureLog_Click(Me, Nothing)

@@ -127,20 +127,6 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
-    Private Sub BtnDisplayCuSerialLog_Click(sender As Object, e As EventArgs) Handles btnDisplayCuSerialLog.Click
-        ShowSerialLog()
-    End Sub
-
-    Private Sub BtnDisplaySiuSerialLog_Click(sender As Object, e As EventArgs) Handles btnDisplaySiuSerialLog.Click
-        ShowSerialLog()
-    End Sub
-
-    ''' <summary>Shows the trace log window as it is (OpenSavedTraceLog without the file dialog).</summary>
-    Private Sub ShowSerialLog()
-        FrmLog.Show()
-        FrmLog.BringToFront()
-    End Sub
-
     Private Sub BtnClearSiuSerialLog_Click(sender As Object, e As EventArgs) Handles btnClearSiuSerialLog.Click
         BtnClearCuSerialLog_Click(Me, Nothing)
     End Sub

@@ -34,8 +34,9 @@ Public Class LogTests
     Public Sub TraceLogIsSavedAndReopened()
         Dim p = StartCuComm("ATCCStandardToolStripMenuItem_Click")
         EnableUnit("InputSIU1ToolStripMenuItem1")
+        OnUi(Sub() CyberCabinet.My.Forms.FrmLog.lstLog.Items.Clear())
         Poll(p, Frame(9, &H34, 3))
-        Handler("CaptureNewTraceToolStripMenuItem_Click")
+        OnUi(Sub() CyberCabinet.My.Forms.FrmMain.btnDisplayCuSerialLog.PerformClick()) ' shows the trace so far
         Dim shown = ShownLines()
         Assert.Contains(shown, Function(l) l.EndsWith(vbTab & "CMD" & vbTab & "09 83 34"))
         Assert.Contains(shown, Function(l) l.Contains(vbTab & "RSP" & vbTab & "09 83 B4"))
