@@ -428,6 +428,7 @@ Partial Public Class FrmMap
                 .AutoSize = True
                 .BorderStyle = BorderStyle.FixedSingle
                 .UseMnemonic = False
+                .UseCompatibleTextRendering = True ' Mono draws no text for it otherwise
                 .Name = "lblLabel_" & panel.Tag.ToString
                 .AutoSize = True
                 .Tag = panel.Tag

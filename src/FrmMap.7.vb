@@ -337,7 +337,7 @@ Partial Public Class FrmMap
         ' loop repeats the pass until only the front-panel count remains.
         Do While Controls.Count > PnlCtlCount 'remove a control from the collection & the array
             For Each obj In Controls
-                If obj.Name.IndexOf("_") <> -1 Then Controls.Remove(obj) 'removes all but front panel controls
+                If obj.Name.IndexOf("_") <> -1 Then Controls.Remove(obj) : obj.Dispose() 'removes all but front panel controls; disposed, so their queued events are dropped
             Next
         Loop
     End Sub

@@ -184,6 +184,55 @@ Public Class MapTests
         Assert.Equal("West100 North50 East100 South50 West100", seen)
     End Sub
 
+    ''' <summary>A label added from the toolbar draws its text inside its border.</summary>
+    <Fact>
+    Public Sub LabelDrawsItsText()
+        StartProgram()
+        OnUi(Sub()
+                 Dim f = FreshMap()
+                 Dialog(Sub() CyberCabinet.My.Forms.FrmMapLabel.txtLabel.Text = "Main St")
+                 Application.SetCompatibleTextRenderingDefault(False) ' as My.Application sets it
+                 Try
+                     f.ToolStripButtonNewLabel.PerformClick()
+                 Finally
+                     Application.SetCompatibleTextRenderingDefault(True)
+                 End Try
+                 Dim Lbl = Items(f, "pnlLabel_").Single().Controls(0).Controls.OfType(Of Label)().Single()
+                 f.BringToFront()
+                 Application.DoEvents()
+                 Using b As New Bitmap(Lbl.Width, Lbl.Height), g = Graphics.FromImage(b)
+                     g.CopyFromScreen(Lbl.PointToScreen(Point.Empty), Point.Empty, b.Size) ' as drawn on the screen
+                     Assert.Contains(Enumerable.Range(2, b.Width - 4), Function(x) Enumerable.Range(2, b.Height - 4).Any(Function(y) b.GetPixel(x, y).GetBrightness() < 0.5))
+                 End Using
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A mouse move still queued for a paver when File > New clears the map (the pointer over it as
+    ''' the box closes) does nothing.
+    ''' </summary>
+    <Fact>
+    Public Sub EventQueuedForAClearedItemDoesNothing()
+        StartProgram()
+        Dim Thrown As Exception = Nothing
+        Dim Catcher As Threading.ThreadExceptionEventHandler = Sub(s, e) Thrown = e.Exception
+        OnUi(Sub()
+                 Dim f = FreshMap()
+                 f.ToolStripButtonNewPaver.PerformClick()
+                 Dim Paver = Items(f, "pnlPaver_").Single()
+                 Dim Handle = Paver.Handle, Msg = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+                 WhenModal(Sub(d) d.DialogResult = DialogResult.Yes)
+                 f.ToolStripButtonNewMap.PerformClick()
+                 ' A mouse move (WM_MOUSEMOVE) for the paver in Mono's message queue.
+                 GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(IntPtr), Msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {Handle, [Enum].ToObject(Msg, &H200), IntPtr.Zero, New IntPtr(&H20002)})
+                 AddHandler Application.ThreadException, Catcher
+                 Application.DoEvents()
+                 RemoveHandler Application.ThreadException, Catcher
+                 Assert.Empty(Items(f, "pnlPaver_"))
+             End Sub)
+        Assert.Null(Thrown)
+    End Sub
+
     <Fact>
     Public Sub DuplicateCopiesEachSelectedItemOnce()
         StartProgram()
