@@ -230,6 +230,7 @@ Partial Friend Class FrmCMU
                 ConfigureLogicToolStripMenuItem.Text = "Configure CMU Logic"
                 DatakeyToolStripMenuItem.Visible = True
                 ConfigureMMU2ToolStripMenuItem.Visible = False
+                ToolStripMMULsFlash.Enabled = False
                 CMUFaultLogToolStripMenuItem.Text = "CMU Fault Log"
                 CMUConfigurationToolStripMenuItem.Text = "CMU Configuration"
                 DatakeyToolStripMenuItem.Text = "Datakey"
@@ -265,9 +266,9 @@ Partial Friend Class FrmCMU
             Case "Add"
                 If Len(FileName) > 0 Then
                     For Each MyFileName As String In RecentDatakeyFiles
-                        ' InStr is a case-insensitive substring test, so a name already contained
-                        ' in a longer stored path counts as present and is not added.
-                        If InStr(MyFileName, FileName, vbTextCompare) <> 0 Then
+                        ' StrComp is a case-insensitive whole-name test, so only a name already
+                        ' stored counts as present and is not added.
+                        If StrComp(MyFileName, FileName, vbTextCompare) = 0 Then
                             New_Found = False
                             Exit For
                         End If
@@ -292,6 +293,7 @@ Partial Friend Class FrmCMU
                             ' IndexOf needs an exact, case-sensitive match, unlike the InStr test.
                             ' When it gives -1, no setting is reset.
                             i = RecentDatakeyFiles.IndexOf(FileName)
+                            If i >= 0 Then i = RecentDatakeyFiles.Count - 1
                             Select Case i
                                 Case 0
                                     My.Settings.LastRecent1DKToolStripMenuItem = "Recent-1"
@@ -481,14 +483,14 @@ Partial Friend Class FrmCMU
                             End If
                         Case &H10
                             If (YelChStatus And &H400) <> 0 Then
-                                If ((YelChStatus And &H8) = 0) Then
+                                If ((YelChStatus And &H10) = 0) Then
                                     ClearanceTime(x) = Date.Now
                                     YellowTimer(x) = 54
                                 End If
                             End If
                         Case &H40
                             If (YelChStatus And &H800) <> 0 Then
-                                If ((YelChStatus And &H10) = 0) Then
+                                If ((YelChStatus And &H40) = 0) Then
                                     ClearanceTime(x) = Date.Now
                                     YellowTimer(x) = 54
                                 End If
@@ -514,7 +516,7 @@ Partial Friend Class FrmCMU
 
                         Case &H10
                             If (YelChStatus And &H4000) <> 0 Then
-                                If ((YelChStatus And &H8) = 0) Then
+                                If ((YelChStatus And &H10) = 0) Then
                                     ClearanceTime(x) = Date.Now
                                     YellowTimer(x) = 54
                                 End If
@@ -522,7 +524,7 @@ Partial Friend Class FrmCMU
 
                         Case &H40
                             If (YelChStatus And &H8000) <> 0 Then
-                                If ((YelChStatus And &H10) = 0) Then
+                                If ((YelChStatus And &H40) = 0) Then
                                     ClearanceTime(x) = Date.Now
                                     YellowTimer(x) = 54
                                 End If
