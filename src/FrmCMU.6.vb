@@ -205,9 +205,9 @@ Partial Friend Class FrmCMU
                     ClearanceGGEnable = (Convert.ToUInt64(DatakeyBuffer(102)) << 24) + (Convert.ToUInt64(DatakeyBuffer(101)) << 16) + (Convert.ToUInt64(DatakeyBuffer(cActiveCurrent)) << 8) + Convert.ToUInt64(DatakeyBuffer(99))
 
                     ' The key stores the minimum flash time in whole seconds, while the timer
-                    ' takes milliseconds, so a stored 6 gives 6000. A stored 0 makes the Interval
-                    ' setter throw, since Windows Forms timers reject values below 1.
-                    TimerMinFlash.Interval = (Val(DatakeyBuffer(227)) * 1000)
+                    ' takes milliseconds, so a stored 6 gives 6000. A stored 0 is raised to 1,
+                    ' since Windows Forms timers reject values below 1.
+                    TimerMinFlash.Interval = Math.Max(1.0, (Val(DatakeyBuffer(227)) * 1000))
 
                 ' In this layout each conflict row is its own 24-bit little-endian word, three
                 ' bytes per row at bytes 1 to 51. Bit k already stands for channel k+1, so no
@@ -269,7 +269,7 @@ Partial Friend Class FrmCMU
 
                     ' Minimum flash seconds sit in byte 73 here. The same seconds-to-milliseconds
                     ' scaling and zero rule apply as in the ATCCMU branch.
-                    TimerMinFlash.Interval = (Val(DatakeyBuffer(73)) * 1000)
+                    TimerMinFlash.Interval = Math.Max(1.0, (Val(DatakeyBuffer(73)) * 1000))
 
                 ' This branch matches the ATCCMU branch line for line through the conflict rows
                 ' and the masks up to byte 106. It differs in three ways: it adds AmuConfig, it
@@ -369,7 +369,7 @@ Partial Friend Class FrmCMU
 
                     ' Byte 158 holds the minimum flash seconds for this model, scaled to
                     ' milliseconds as in the ATCCMU branch.
-                    TimerMinFlash.Interval = (Val(DatakeyBuffer(158)) * 1000)
+                    TimerMinFlash.Interval = Math.Max(1.0, (Val(DatakeyBuffer(158)) * 1000))
             End Select
         End If   ' DatakeyValid = True
 

@@ -21,16 +21,16 @@ Public Class CmuTests
 
     ''' <summary>
     ''' A 512-byte ATC datakey (format &amp;H20): every pair permissive except channels 1 and 2
-    ''' (bit 0 of byte 1 clear), all 32 channels monitored (bytes 241-244), 2 s minimum flash, CRC in
-    ''' bytes 510-511.
+    ''' (bit 0 of byte 1 clear), all 32 channels monitored (bytes 241-244), MinFlash seconds of
+    ''' minimum flash, CRC in bytes 510-511.
     ''' </summary>
-    Private Shared Function AtcKey() As Byte()
+    Private Shared Function AtcKey(Optional MinFlash As Byte = 2) As Byte()
         Dim Key(511) As Byte
         Key(0) = &H20
         For i As Integer = 1 To 62 : Key(i) = &HFF : Next
         Key(1) = &HFE
         For i As Integer = 241 To 244 : Key(i) = &HFF : Next
-        Key(227) = 2
+        Key(227) = MinFlash
         ModuleComm.CalculateCRC(Key, 510, ModuleComm.CrcActionTypes.Generate)
         Return Key
     End Function
@@ -90,6 +90,10 @@ Public Class CmuTests
         Assert.Contains("Read Completed, but the Datakey Checksum Is Not valid. The file may be corrupted", Texts)
         Assert.Contains(Texts, Function(t) t.StartsWith("A Datakey has not been loaded yet."))
         Assert.False(OnUi(Function() Cmu().DatakeyValid OrElse CmuEnable))
+
+        ' A key that asks for no minimum flash time is taken too.
+        Answering(Sub() Cmu().ProcessDatakeyFile(KeyFile(AtcKey(0), "noflash.key")))
+        Assert.True(OnUi(Function() Cmu().DatakeyValid))
 
         Answering(Sub()
                       Cmu().ProcessDatakeyFile(KeyFile(AtcKey(), "good.key"))
