@@ -422,7 +422,7 @@ Partial Friend Class FrmCMU
                         RedChStatus = RedChStatus And &H7Fs
                         YelChStatus = YelChStatus And &HFs
                         GrnChStatus = GrnChStatus And &H7Fs
-                        For i = 23 To 53
+                        For i = 21 To 53
                             Module_ControlArray1.CmuSignalOff(i).Visible = True
                         Next
                         Module_ControlArray1.CmuSignalOff(13).Visible = True
