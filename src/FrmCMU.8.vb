@@ -243,20 +243,20 @@ Partial Friend Class FrmCMU
             End If
           Case 1 'SIU2-IOU
             If My.Settings.LastCmuLFIo1 < 32 Then
-              If My.Settings.LastCmuStPolarity = SetLsFlash Then
+              If My.Settings.LastCmuLFPolarity = SetLsFlash Then
                 MMULogicBiu2(My.Settings.LastCmuLFIo1 - 9) = True
               Else
                 MMULogicBiu2(My.Settings.LastCmuLFIo1 - 9) = False
               End If
             End If
           Case 2 'SIU3-IOU
-            If My.Settings.LastCmuStPolarity = SetLsFlash Then
+            If My.Settings.LastCmuLFPolarity = SetLsFlash Then
               MMULogicBiu3(My.Settings.LastCmuLFIo1) = True
             Else
               MMULogicBiu3(My.Settings.LastCmuLFIo1) = False
             End If
           Case 3 'SIU4-IOU
-            If My.Settings.LastCmuStPolarity = SetLsFlash Then
+            If My.Settings.LastCmuLFPolarity = SetLsFlash Then
               MMULogicBiu4(My.Settings.LastCmuLFIo1) = True
             Else
               MMULogicBiu4(My.Settings.LastCmuLFIo1) = False
@@ -278,20 +278,20 @@ Partial Friend Class FrmCMU
             End If
           Case 1 'SIU2-IOU
             If My.Settings.LastCmuLFIo2 < 32 Then
-              If My.Settings.LastCmuStPolarity = SetLsFlash Then
+              If My.Settings.LastCmuLFPolarity = SetLsFlash Then
                 MMULogicBiu2(My.Settings.LastCmuLFIo2 - 9) = True
               Else
                 MMULogicBiu2(My.Settings.LastCmuLFIo2 - 9) = False
               End If
             End If
           Case 2 'SIU3-IOU
-            If My.Settings.LastCmuStPolarity = SetLsFlash Then
+            If My.Settings.LastCmuLFPolarity = SetLsFlash Then
               MMULogicBiu3(My.Settings.LastCmuLFIo2) = True
             Else
               MMULogicBiu3(My.Settings.LastCmuLFIo2) = False
             End If
           Case 3 'SIU4-IOU
-            If My.Settings.LastCmuStPolarity = SetLsFlash Then
+            If My.Settings.LastCmuLFPolarity = SetLsFlash Then
               MMULogicBiu4(My.Settings.LastCmuLFIo2) = True
             Else
               MMULogicBiu4(My.Settings.LastCmuLFIo2) = False
