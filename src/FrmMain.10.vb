@@ -168,7 +168,7 @@ Partial Public Class FrmMain
                         ' A window that is not visible on any screen is moved to the top of the
                         ' first screen's working area so it can be reached.
                         If Not IsOnScreen(FrmCMU) Then
-                            FrmCMU.Left = (screens(0).WorkingArea.Width - Width) / 2
+                            FrmCMU.Left = (screens(0).WorkingArea.Width - FrmCMU.Width) / 2
                             FrmCMU.Top = screens(0).WorkingArea.Top
                         End If
                     End If
@@ -281,7 +281,7 @@ Partial Public Class FrmMain
                     If UBound(sTokens) > 0 Then
                         lblOutputSiu3.Top = sTokens(0)
                         lblOutputSiu3.Left = sTokens(1)
-                        pnlOutputSiu3.Top = sTokens(0) + lblOutputSiu2.Height
+                        pnlOutputSiu3.Top = sTokens(0) + lblOutputSiu3.Height
                         pnlOutputSiu3.Left = sTokens(1)
                     End If
 
