@@ -502,6 +502,21 @@ Partial Public Class FrmMain
                     End Select
 
                 Next
+
+                ' The slot just past the remaining entries held the removed name; it goes back to its
+                ' placeholder.
+                Select Case RecentProjectFiles.Count
+                    Case 0
+                        My.Settings.LastRecent1ToolStripMenuItem = "Recent-1"
+                    Case 1
+                        My.Settings.LastRecent2ToolStripMenuItem = "Recent-2"
+                    Case 2
+                        My.Settings.LastRecent3ToolStripMenuItem = "Recent-3"
+                    Case 3
+                        My.Settings.LastRecent4ToolStripMenuItem = "Recent-4"
+                    Case 4
+                        My.Settings.LastRecent5ToolStripMenuItem = "Recent-5"
+                End Select
             End If
             ' True means a non-empty name was given, whether or not anything matched. False is
             ' returned only when the name is empty or Nothing, since Len of Nothing is 0.
