@@ -362,7 +362,7 @@ Partial Public Class FrmMain
                                     'RIOR
                                     If (UBound(R) = &H2) AndAlso (Max = &HB) Then
                                         SendCuResponse(Response23)
-                                        Command22Ready = True
+                                        Command23Ready = True
                                         If Not PlayLogMode Then
                                             ReplayLog.Add(New SerialRecord(Dt, "CHK", CheckBiu12))
                                             If ReplayLog.Count > cReplayLogLength Then
@@ -528,7 +528,7 @@ Partial Public Class FrmMain
                                 ' 15, which is 16 bytes after the trim.
                                 Case &H33
                                     'UDIO
-                                    If (UBound(R) = &H3 + (R(3) * 3)) Then
+                                    If (UBound(R) >= &H3) AndAlso (UBound(R) = &H3 + (R(3) * 3)) Then
                                         Response51(0) = Max
                                         SendCuResponse(Response51)
                                         Select Case Max
@@ -765,7 +765,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer1.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -823,7 +823,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer3.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -862,7 +862,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer5.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -901,7 +901,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer6.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -940,7 +940,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer7.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -979,7 +979,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer4.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -1018,7 +1018,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer9.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -1057,7 +1057,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer10.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -1096,7 +1096,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer11.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -1135,7 +1135,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer12.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -1174,7 +1174,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer13.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -1213,7 +1213,7 @@ Partial Public Class FrmMain
                                                         M += &H8
                                                         N = 255
                                                     End If
-                                                    If N = 1024 Then
+                                                    If TransitionBuffer20.Count >= 1024 Then
                                                         M += &H4
                                                         N = 255
                                                     End If
@@ -1318,7 +1318,7 @@ Partial Public Class FrmMain
                                 ' frame is then fitted to Command56 before the copy.
                                 Case &H38
                                     'MODR
-                                    If (UBound(R) = &H3 + (R(4) * 2)) Then
+                                    If (UBound(R) >= &H4) AndAlso (UBound(R) = &H3 + (R(4) * 2)) Then
                                         Response56(0) = Max
                                         SendCuResponse(Response56)
                                         ReDim Preserve R(UBound(Command56))
@@ -1335,7 +1335,7 @@ Partial Public Class FrmMain
                                 Case &H39
                                     ' Byte 4 counts seven-byte items, so R(4) = 2 requires UBound
                                     ' 17. The frame is then fitted to Command57 before the copy.
-                                    If (UBound(R) = &H3 + (R(4) * 7)) Then
+                                    If (UBound(R) >= &H4) AndAlso (UBound(R) = &H3 + (R(4) * 7)) Then
                                         Response57(0) = Max
                                         SendCuResponse(Response57)
                                         ReDim Preserve R(UBound(Command57))

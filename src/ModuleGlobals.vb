@@ -246,7 +246,7 @@ Public Module ModuleGlobals
 
     ''' <summary>Set by the listener when a frame is stored, cleared by TimerCuReceiver.</summary>
     Public Command0Ready, Command1Ready, Command3Ready, Command9Ready, Command10Ready, Command11Ready, Command12Ready, Command13Ready As Boolean
-    Public Command18Ready, Command20Ready, Command21Ready, Command22Ready, Command24Ready, Command25Ready, Command26Ready, Command27Ready As Boolean
+    Public Command18Ready, Command20Ready, Command21Ready, Command22Ready, Command23Ready, Command24Ready, Command25Ready, Command26Ready, Command27Ready As Boolean
     Public Command30Ready, Command40Ready, Command50Ready, Command56Ready, Command57Ready, Command61Ready, Command62Ready As Boolean
     Public Command66Ready, Command67Ready, Command81Ready, Command83Ready As Boolean
     Public Command51_1Ready, Command51_3Ready, Command51_4Ready, Command51_5Ready, Command51_6Ready, Command51_7Ready As Boolean

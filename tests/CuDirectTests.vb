@@ -96,6 +96,9 @@ Public Class CuDirectTests
                  chkSIU1(5).Checked = True
              End Sub)
 
+        ' A UDIO frame cut before its count byte gets no answer, and the listener goes on.
+        Assert.Null(Poll(p, Frame(1, &H33, 3), 600))
+
         ' SIU output frame (DIO) to output SIU1: channel 0 on, opto input 1 on.
         Assert.Equal("01-83-B7", Head(Poll(p, Frame(1, &H37, 19, 1, 0, 0, 0, 0, 0, 0, 2))))
         Assert.True(WaitFor(Function() SIU1OutOptoled(1).FillStyle = FillStyle.Solid AndAlso Not SignalOff(0).Visible))
