@@ -80,9 +80,9 @@ Partial Public Class FrmMain
                     ' are added minus 1 and the year as 2000 + value - 1. These Adds depend on
                     ' CuTime still holding that minimum. Example: 6, 15, 24, 13, 5, 9 gives 15 Jun
                     ' 2024 13:05:09.
+                    CuTime = CuTime.AddYears(Command9(5) + 2000 - 1)
                     CuTime = CuTime.AddMonths(Command9(3) - 1)
                     CuTime = CuTime.AddDays(Command9(4) - 1) 'note add seems to work, others do not. try .timespan
-                    CuTime = CuTime.AddYears(Command9(5) + 2000 - 1)
                     CuTime = CuTime.AddHours(Command9(6))
                     CuTime = CuTime.AddMinutes(Command9(7))
                     CuTime = CuTime.AddSeconds(Command9(8))
@@ -735,9 +735,9 @@ Partial Public Class FrmMain
             If Command66Ready Then
                 ' Same layout and handling as Command9 in the TS2 branch.
                 If Command66(3) + Command66(4) + Command66(5) + Command66(6) + Command66(7) + Command66(8) Then
+                    CuTime = CuTime.AddYears(Command66(5) + 2000 - 1)
                     CuTime = CuTime.AddMonths(Command66(3) - 1)
                     CuTime = CuTime.AddDays(Command66(4) - 1) 'note add seems to work, others do not. try .timespan
-                    CuTime = CuTime.AddYears(Command66(5) + 2000 - 1)
                     CuTime = CuTime.AddHours(Command66(6))
                     CuTime = CuTime.AddMinutes(Command66(7))
                     CuTime = CuTime.AddSeconds(Command66(8))
