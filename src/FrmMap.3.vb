@@ -202,9 +202,9 @@ Partial Public Class FrmMap
                 ' New Bitmap throws if the file is missing or is not an image, and the file stays
                 ' open while the Bitmap lives.
                 .Image = New Bitmap(.ImageLocation)
-                ' Scales the photo by its width against a 500 box, e.g. a 1000x500 image gives
-                ' width 250 and, keeping the aspect ratio, height 125.
-                .Width = 500 * (500 / pic.Image.Width)
+                ' Scales the photo to fit a 500 box, e.g. a 1000x500 image gives
+                ' width 500 and, keeping the aspect ratio, height 250.
+                .Width = pic.Image.Width * Math.Min(500 / pic.Image.Width, 500 / pic.Image.Height)
                 .Height = .Width / (pic.Image.Width / pic.Image.Height)
                 .SendToBack()
                 .Name = "picPhoto_" & panel.Tag.ToString
@@ -312,7 +312,7 @@ Partial Public Class FrmMap
                 .Width = 0
                 .Height = 0
                 .Image = My.Resources.Lane_Nobar
-                .SizeMode = AutoSize
+                .SizeMode = PictureBoxSizeMode.AutoSize
                 .Name = "picPaver_" & panel.Tag.ToString
                 .Tag = panel.Tag
                 AddHandler .Click, AddressOf Me.Icon_Click

@@ -101,6 +101,7 @@ Public Class MapTests
                              f.ToolStripButtonNewLabel.PerformClick()
                              FileDialog(photo)
                              f.ToolStripButtonNewPhoto.PerformClick()
+                             Assert.Equal(500, Items(f, "pnlPhoto").Single().Width)   ' scaled to fit its 500 box
                              AddDetector(f, 0, 3, "Det 3")
                              AddDetector(f, 5, 4, "VO 4")
                              AddSignal(f, SignalType.cBeaconYdriver, 8, 1)
@@ -117,6 +118,7 @@ Public Class MapTests
                                      f.RecentMapToolStripMenuItem.First(Function(r) r.Text = map).PerformClick()
                                      Return MapText(f)
                                  End Function))
+
     End Sub
 
     <Fact>
