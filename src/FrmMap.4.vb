@@ -13,7 +13,8 @@ Partial Public Class FrmMap
         activeScreen = Screen.FromControl(FrmMain.grpSiuDirectControls)
         Dim iLeft As Double = activeScreen.Bounds.Left +
           ((activeScreen.Bounds.Right - activeScreen.Bounds.Left) / 2) - (Me.Width / 2)
-        Dim iTop As Double = (activeScreen.Bounds.Bottom / 2) - (Me.Height / 2)
+        Dim iTop As Double = activeScreen.Bounds.Top +
+          ((activeScreen.Bounds.Bottom - activeScreen.Bounds.Top) / 2) - (Me.Height / 2)
         ' Manual start position makes the Location below take effect. The form is centered
         ' horizontally on the screen that shows the main form's direct control group, and the
         ' Double coordinates are converted to integers when the Point is built.
