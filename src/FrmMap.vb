@@ -33,10 +33,9 @@ Partial Public Class FrmMap
             Case "Add"      ' Add the filename to the recent files list if it is not there already
                 If Len(fFileName) > 0 Then
                     For Each sLocal In RecentMapFiles
-                        ' This is a case-insensitive substring test, not an equality test. An
-                        ' existing entry that merely contains fFileName is enough to block the
-                        ' add.
-                        If InStr(sLocal, fFileName, CompareMethod.Text) Then
+                        ' This is a case-insensitive equality test. Only an existing entry equal
+                        ' to fFileName blocks the add.
+                        If String.Equals(sLocal, fFileName, StringComparison.OrdinalIgnoreCase) Then
                             bAdd = False
                             Exit For
                         End If
@@ -62,8 +61,20 @@ Partial Public Class FrmMap
                             Exit For
                         End If
                     Next
-                    If bAdd Then
-                        RecentMapFiles.Remove(fFileName)
+                    If bAdd AndAlso RecentMapFiles.Remove(fFileName) Then
+                        ' The slot just past the shorter list held its last name.
+                        Select Case RecentMapFiles.Count
+                            Case 0
+                                My.Settings.LastRecent1MapToolStripMenuItem = "Recent-1"
+                            Case 1
+                                My.Settings.LastRecent2MapToolStripMenuItem = "Recent-2"
+                            Case 2
+                                My.Settings.LastRecent3MapToolStripMenuItem = "Recent-3"
+                            Case 3
+                                My.Settings.LastRecent4MapToolStripMenuItem = "Recent-4"
+                            Case 4
+                                My.Settings.LastRecent5MapToolStripMenuItem = "Recent-5"
+                        End Select
                     End If
                 Else
                     Exit Select
@@ -74,8 +85,8 @@ Partial Public Class FrmMap
         For iLoop As Integer = 0 To 4
             RecentMapToolStripMenuItem(iLoop).Visible = False
         Next
-        ' A setting is written only for indices present in the list. Slots beyond Count keep their
-        ' earlier stored value.
+        ' A setting is written only for indices present in the list. The slot a removal frees was
+        ' put back to its placeholder above.
         For iLoop As Integer = 0 To RecentMapFiles.Count - 1
             RecentMapToolStripMenuItem(iLoop).Text = RecentMapFiles(iLoop)
             RecentMapToolStripMenuItem(iLoop).Visible = True
@@ -99,18 +110,18 @@ Partial Public Class FrmMap
     Public Sub Icon_Click(sender As Object, e As MouseEventArgs)
         Dim iIndex, iChkIndex As Integer
 
-        ' Only a click on the checkbox sets iChkIndex. For every other sender it stays 0. Senders
-        ' that are not a pnlB panel, a checkbox or a label are cast to PictureBox.
+        ' Senders that are not a pnlB panel, a checkbox or a label are cast to PictureBox.
         If Mid$(sender.Name, 1, 4) = "pnlB" Then
             iIndex = GetPnlIndex(CType(sender, Panel).Tag)
         ElseIf Mid$(sender.Name, 1, 3) = "chk" Then
             iIndex = GetPnlIndex(CType(sender, CheckBox).Tag)
-            iChkIndex = GetChkIndex(CType(sender, CheckBox).Tag)
         ElseIf Mid$(sender.Name, 1, 3) = "lbl" Then
             iIndex = GetPnlIndex(CType(sender, Label).Tag)
         Else
             iIndex = GetPnlIndex(CType(sender, PictureBox).Tag)
         End If
+        ' A detector's checkbox shares its panel's Tag, whichever of its parts was clicked.
+        iChkIndex = GetChkIndex(pnlCtlList(iIndex).Tag)
         If EditMode Then
             ' A panel counts as selected when its BackColor equals cSelectColor.
             If pnlCtlList(iIndex).BackColor <> cSelectColor Then

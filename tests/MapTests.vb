@@ -119,6 +119,12 @@ Public Class MapTests
                                      Return MapText(f)
                                  End Function))
 
+        ' A listed map that is gone is dropped from the list, and no setting keeps it for the next start.
+        IO.File.Delete(map)
+        Answering(Sub() CyberCabinet.My.Forms.FrmMap.RecentMapToolStripMenuItem.First(Function(r) r.Text = map).PerformClick())
+        Dim s = CyberCabinet.My.Settings
+        Assert.DoesNotContain(map, {s.LastRecent1MapToolStripMenuItem, s.LastRecent2MapToolStripMenuItem, s.LastRecent3MapToolStripMenuItem,
+                                    s.LastRecent4MapToolStripMenuItem, s.LastRecent5MapToolStripMenuItem})
     End Sub
 
     <Fact>
