@@ -200,7 +200,7 @@ Module ModuleResize
                 IsCorner = True
 
             ElseIf (mpos.X > Target.Left + Target.Width - cCornerGrab And mpos.X < Target.Left + Target.Width) _
-                And (mpos.Y > Target.Top And mpos.Y < Target.Top + cCornerGrab) Then
+                And (mpos.Y > Target.Top And mpos.Y < Target.Top + cGrabWidth) Then
                 ResizeDir(Target) = ResizeDirection.TopRight
                 IsCorner = True
             ElseIf (mpos.X > Target.Left + Target.Width - cGrabWidth And mpos.X < Target.Left + Target.Width) _
@@ -232,22 +232,14 @@ Module ModuleResize
             ' X is tested before Y, so where a side edge and the top or bottom edge overlap, the
             ' side wins. On a panel narrower than 20 px, Left wins over Right.
             If (mpos.X > Target.Left) And (mpos.X < Target.Left + cGrabWidth) Then
-                ' A hit on a disabled edge leaves ResizeDir unchanged rather than setting None.
-                If EnableWest Then
-                    ResizeDir(Target) = ResizeDirection.Left
-                End If
+                ' A hit on a disabled edge sets ResizeDir to None.
+                ResizeDir(Target) = If(EnableWest, ResizeDirection.Left, ResizeDirection.None)
             ElseIf (mpos.X > Target.Left + Target.Width - cGrabWidth) And (mpos.X < Target.Left + Target.Width) Then
-                If EnableEast Then
-                    ResizeDir(Target) = ResizeDirection.Right
-                End If
+                ResizeDir(Target) = If(EnableEast, ResizeDirection.Right, ResizeDirection.None)
             ElseIf (mpos.Y > Target.Top) And (mpos.Y < Target.Top + cGrabWidth) Then
-                If EnableNorth Then
-                    ResizeDir(Target) = ResizeDirection.Top
-                End If
+                ResizeDir(Target) = If(EnableNorth, ResizeDirection.Top, ResizeDirection.None)
             ElseIf (mpos.Y > Target.Top + Target.Height - cGrabWidth) And (mpos.Y < Target.Top + Target.Height) Then
-                If EnableSouth Then
-                    ResizeDir(Target) = ResizeDirection.Bottom
-                End If
+                ResizeDir(Target) = If(EnableSouth, ResizeDirection.Bottom, ResizeDirection.None)
             Else
                 ResizeDir(Target) = ResizeDirection.None
             End If
