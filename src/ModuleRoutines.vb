@@ -91,16 +91,17 @@ Module ModuleRoutines
             Sb1ListenerActive = False
         End If
 
-        FrmMain.TimerCuReceiver.Enabled = True
+        FrmMain.TimerCuReceiver.Enabled = action
     End Sub
 
 
     Public Function DetectUSBDevice(DeviceName As String) As Boolean
         ' Any failure, including a malformed caption, ends in False.
         Try
-            Dim ManagementObjectSearch As New ManagementObjectSearcher("SELECT * From Win32_PnPEntity")
+            Using ManagementObjectSearch As New ManagementObjectSearcher("SELECT * From Win32_PnPEntity")
+            Using Results As ManagementObjectCollection = ManagementObjectSearch.Get()
 
-            For Each Item As ManagementObject In ManagementObjectSearch.Get()
+            For Each Item As ManagementObject In Results
                 Dim Caption = CType(Item("Caption"), String)
                 Dim DeviceID = CType(Item("DeviceID"), String)
 
@@ -116,6 +117,8 @@ Module ModuleRoutines
                 End If
 
             Next
+            End Using
+            End Using
         Catch ex As Exception
         End Try
 
