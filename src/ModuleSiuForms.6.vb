@@ -137,11 +137,11 @@ Partial Module ModuleSiuForms
         B = 1
         For I = 0 To 7
 
-            If Not Module_ControlArray1.chkBIU2Misc(I + 8).Checked Then
+            If Not Module_ControlArray1.chkBIU2Misc(I + 15).Checked Then
                 If (Tfbuffer(6) And B) Then
-                    CType(Module_ControlArray1.shpBIU2Misc(I + 8), SimpleShape).FillStyle = CType(-1, FillStyle)
+                    CType(Module_ControlArray1.shpBIU2Misc(I + 15), SimpleShape).FillStyle = CType(-1, FillStyle)
                 Else
-                    CType(Module_ControlArray1.shpBIU2Misc(I + 8), SimpleShape).FillStyle = CType(-2, FillStyle)
+                    CType(Module_ControlArray1.shpBIU2Misc(I + 15), SimpleShape).FillStyle = CType(-2, FillStyle)
                 End If
             End If
             B = B * 2
@@ -253,7 +253,7 @@ Partial Module ModuleSiuForms
 
         B = 1
         For I = 0 To 7
-            If Not Module_ControlArray1.chkBIU3Misc(I).Checked Then
+            If Not Module_ControlArray1.chkBIU3Misc(I + 15).Checked Then
                 If (Tfbuffer(3) And B) Then
                     CType(Module_ControlArray1.shpBIU3Misc(I + 15), SimpleShape).FillStyle = CType(-1, FillStyle)
                 Else
@@ -265,7 +265,7 @@ Partial Module ModuleSiuForms
 
         B = 1
         For I = 0 To 7
-            If Not Module_ControlArray1.chkBIU3Misc(I + 8).Checked Then
+            If Not Module_ControlArray1.chkBIU3Misc(I + 23).Checked Then
                 If (Tfbuffer(4) And B) Then
                     CType(Module_ControlArray1.shpBIU3Misc(I + 23), SimpleShape).FillStyle = CType(-1, FillStyle)
                 Else
@@ -277,7 +277,7 @@ Partial Module ModuleSiuForms
 
         B = 1
         For I = 0 To 7
-            If Not Module_ControlArray1.chkBIU3Misc(I + 8).Checked Then
+            If Not Module_ControlArray1.chkBIU3Misc(I + 31).Checked Then
                 If (Tfbuffer(5) And B) Then
                     CType(Module_ControlArray1.shpBIU3Misc(I + 31), SimpleShape).FillStyle = CType(-1, FillStyle)
                 Else
@@ -289,7 +289,7 @@ Partial Module ModuleSiuForms
 
         B = 1
         For I = 0 To 7
-            If Not Module_ControlArray1.chkBIU3Misc(I + 8).Checked Then
+            If Not Module_ControlArray1.chkBIU3Misc(I + 39).Checked Then
                 If (Tfbuffer(6) And B) Then
                     CType(Module_ControlArray1.shpBIU3Misc(I + 39), SimpleShape).FillStyle = CType(-1, FillStyle)
                 Else
@@ -398,7 +398,7 @@ Partial Module ModuleSiuForms
 
         B = 1
         For I = 0 To 7
-            If Not Module_ControlArray1.chkBIU4Misc(I).Checked Then
+            If Not Module_ControlArray1.chkBIU4Misc(I + 15).Checked Then
                 If (Tfbuffer(3) And B) Then
                     CType(Module_ControlArray1.shpBIU4Misc(I + 15), SimpleShape).FillStyle = CType(-1, FillStyle)
                 Else
@@ -410,7 +410,7 @@ Partial Module ModuleSiuForms
 
         B = 1
         For I = 0 To 7
-            If Not Module_ControlArray1.chkBIU4Misc(I + 8).Checked Then
+            If Not Module_ControlArray1.chkBIU4Misc(I + 23).Checked Then
                 If (Tfbuffer(4) And B) Then
                     CType(Module_ControlArray1.shpBIU4Misc(I + 23), SimpleShape).FillStyle = CType(-1, FillStyle)
                 Else
@@ -422,7 +422,7 @@ Partial Module ModuleSiuForms
 
         B = 1
         For I = 0 To 7
-            If Not Module_ControlArray1.chkBIU4Misc(I + 8).Checked Then
+            If Not Module_ControlArray1.chkBIU4Misc(I + 31).Checked Then
                 If (Tfbuffer(5) And B) Then
                     CType(Module_ControlArray1.shpBIU4Misc(I + 31), SimpleShape).FillStyle = CType(-1, FillStyle)
                 Else
@@ -434,7 +434,7 @@ Partial Module ModuleSiuForms
 
         B = 1
         For I = 0 To 7
-            If Not Module_ControlArray1.chkBIU4Misc(I + 8).Checked Then
+            If Not Module_ControlArray1.chkBIU4Misc(I + 39).Checked Then
                 If (Tfbuffer(6) And B) Then
                     CType(Module_ControlArray1.shpBIU4Misc(I + 39), SimpleShape).FillStyle = CType(-1, FillStyle)
                 Else
