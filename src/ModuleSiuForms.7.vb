@@ -237,26 +237,26 @@ Partial Module ModuleSiuForms
                     polarity = True
                 End If
                 If My.Settings.LastCmuLFPolarity = polarity Then
-                    ' LastCmuLFIo1 \ 8 picks the byte above offset 3, and Mod 8 picks the bit. For
-                    ' example, 13 sets bit 5 (value 32) of Inbuffer(4). This writes into the
+                    ' LastCmuLFIo1 \ 8 picks the byte above offset modifier, and Mod 8 picks the bit. For
+                    ' example, 13 sets bit 5 (value 32) of Inbuffer(1 + modifier). This writes into the
                     ' caller's array, so the routed bit is still set after this returns.
                     Select Case My.Settings.LastCmuLFIo1 Mod 8
                         Case 0
-                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) Or 1
+                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) Or 1
                         Case 1
-                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) Or 2
+                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) Or 2
                         Case 2
-                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) Or 4
+                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) Or 4
                         Case 3
-                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) Or 8
+                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) Or 8
                         Case 4
-                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) Or 16
+                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) Or 16
                         Case 5
-                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) Or 32
+                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) Or 32
                         Case 6
-                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) Or 64
+                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) Or 64
                         Case 7
-                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + 3) Or 128
+                            Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) = Inbuffer(My.Settings.LastCmuLFIo1 \ 8 + modifier) Or 128
                     End Select
                 End If
             End If
