@@ -158,7 +158,7 @@ Partial Public Class FrmMain
 #Region "Recent projects, background"
 
     ''' <summary>
-    ''' Adds a project file to the recent list (unless an entry already contains it) or removes it,
+    ''' Adds a project file to the recent list (unless it is already listed) or removes it,
     ''' then shows one menu item per entry and stores the entries in settings. An empty name
     ''' changes nothing and returns False.
     ''' </summary>
@@ -170,7 +170,7 @@ Partial Public Class FrmMain
         Select Case Action
             Case "Add"
                 For Each sName As String In RecentProjectFiles
-                    If InStr(sName, FileName, CompareMethod.Text) <> 0 Then
+                    If StrComp(sName, FileName, CompareMethod.Text) = 0 Then
                         bNew = False
                         Exit For
                     End If
@@ -181,8 +181,9 @@ Partial Public Class FrmMain
                     If RecentProjectFiles.Count > cRecentProjectFilesMax Then RecentProjectFiles.RemoveAt(0)
                 End If
             Case "Remove"
-                ' The removed name's slot goes back to its placeholder, as FrmCMU does for datakeys.
-                Select Case RecentProjectFiles.IndexOf(FileName)
+                ' The last slot goes back to its placeholder, as FrmCMU does for datakeys; the
+                ' slots before it are rewritten below.
+                Select Case If(RecentProjectFiles.Contains(FileName), RecentProjectFiles.Count - 1, -1)
                     Case 0 : My.Settings.LastRecent1ToolStripMenuItem = "Recent-1"
                     Case 1 : My.Settings.LastRecent2ToolStripMenuItem = "Recent-2"
                     Case 2 : My.Settings.LastRecent3ToolStripMenuItem = "Recent-3"
