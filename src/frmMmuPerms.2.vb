@@ -14,9 +14,8 @@ Partial Public Class frmMmuPerms
         ' measured from that screen's own left edge. For example, Left 1920, Right 3840 and Width
         ' 600 give 1920 + (960 - 300) = 2580.
         Dim xPos As Double = ownerScreen.Bounds.Left + ((ownerScreen.Bounds.Right - ownerScreen.Bounds.Left) / 2 - Me.Width / 2)
-        ' The vertical position is half the screen's Bottom coordinate, not half its height, minus
-        ' half the form height. For example, Bottom 1080 and Height 700 give 540 - 350 = 190.
-        Dim yPos As Double = ownerScreen.Bounds.Bottom / 2 - Me.Height / 2
+        ' Vertically it is centred the same way, from the screen's own top edge.
+        Dim yPos As Double = ownerScreen.Bounds.Top + ((ownerScreen.Bounds.Bottom - ownerScreen.Bounds.Top) / 2 - Me.Height / 2)
         ' StartPosition is set to Manual so that the Location assigned on the next line is the one
         ' used.
         Me.StartPosition = FormStartPosition.Manual

@@ -32,7 +32,7 @@ Partial Public Class frmMmuPerms
     Friend Shared Sub CentreOnCmu(ByVal Page As Form)
         Dim ownerScreen As Screen = Screen.FromControl(FrmCMU.MenuStripCMU)
         Dim xPos As Double = ownerScreen.Bounds.Left + ((ownerScreen.Bounds.Right - ownerScreen.Bounds.Left) / 2 - Page.Width / 2)
-        Dim yPos As Double = ownerScreen.Bounds.Bottom / 2 - Page.Height / 2
+        Dim yPos As Double = ownerScreen.Bounds.Top + ((ownerScreen.Bounds.Bottom - ownerScreen.Bounds.Top) / 2 - Page.Height / 2)
         Page.StartPosition = FormStartPosition.Manual
         Page.Location = New Point(xPos, yPos)
     End Sub
