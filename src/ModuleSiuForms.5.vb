@@ -11,7 +11,6 @@ Partial Module ModuleSiuForms
         '*****************************************************************
         '*| Build the frame bytes from the BIU3 inputs
         '*****************************************************************
-        Dim i As Integer
         Dim j As Integer
         Dim k As Integer
 
@@ -134,7 +133,6 @@ Partial Module ModuleSiuForms
         '*****************************************************************
         '*| Build the frame bytes from the BIU4 inputs
         '*****************************************************************
-        Dim i As Integer
         Dim j As Integer
         Dim k As Integer
 
@@ -249,8 +247,6 @@ Partial Module ModuleSiuForms
         '*****************************************************************
         '*| Build the frame bytes from the BIU9 inputs
         '*****************************************************************
-        Dim i As Integer
-        Dim j As Integer
         Dim k As Integer
 
         Dim or_byte As UInteger
@@ -374,8 +370,6 @@ Partial Module ModuleSiuForms
         '*****************************************************************
         '*| Build the frame bytes from the BIU10 inputs
         '*****************************************************************
-        Dim i As Integer
-        Dim j As Integer
         Dim k As Integer
 
         Dim or_byte As UInteger
@@ -483,8 +477,6 @@ Partial Module ModuleSiuForms
         '*****************************************************************
         '*| Build the frame bytes from the BIU11 inputs
         '*****************************************************************
-        Dim i As Integer
-        Dim j As Integer
         Dim k As Integer
 
         Dim or_byte As UInteger
@@ -592,8 +584,6 @@ Partial Module ModuleSiuForms
         '*****************************************************************
         '*| Build the frame bytes from the BIU12 inputs
         '*****************************************************************
-        Dim i As Integer
-        Dim j As Integer
         Dim k As Integer
 
         Dim or_byte As UInteger
@@ -699,8 +689,6 @@ Partial Module ModuleSiuForms
     Public Sub PaintBIU1(ByVal Tfbuffer() As Byte)
         Dim i As Integer
         Dim j As Integer
-        Dim index_2 As Short
-        Dim or_byte As Integer
         Dim bit_value As Integer
         ' Channel lamps 0 to 23 come from frame bytes 3 to 8, four per byte.
         For j = 0 To 5
@@ -787,8 +775,6 @@ Partial Module ModuleSiuForms
         ' from 8, byte 6 lamps from 15, and byte 7 the opto lamps. Unlike PaintBIU1, it does not
         ' check PlayLogMode.
         Dim i As Integer
-        Dim index_2 As Short
-        Dim or_byte As Integer
         Dim bit_value As Integer
         '************************************************
         '| Change GUI Debug Colors for MDR1

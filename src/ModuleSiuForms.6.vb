@@ -101,7 +101,7 @@ Partial Module ModuleSiuForms
     ''' </summary>
     Public Sub PaintBIU2Rsp(ByVal Tfbuffer() As Byte)
 
-        Dim I, ua As Integer
+        Dim I As Integer
         Dim B As Integer
 
         ' The mask starts at 2, so bit 0 of byte 4 is not shown. Bits 1 to 7 light misc 0 to 6, so
@@ -248,7 +248,7 @@ Partial Module ModuleSiuForms
     ''' </summary>
     Public Sub PaintBIU3Rsp(ByVal Tfbuffer() As Byte)
 
-        Dim I, ua As Integer
+        Dim I As Integer
         Dim B As Integer
 
         B = 1
@@ -393,7 +393,7 @@ Partial Module ModuleSiuForms
     ''' </summary>
     Public Sub PaintBIU4Rsp(ByVal Tfbuffer() As Byte)
 
-        Dim I, ua As Integer
+        Dim I As Integer
         Dim B As Integer
 
         B = 1
@@ -463,7 +463,7 @@ Partial Module ModuleSiuForms
     ''' </summary>
     Public Sub PaintBIU9(ByVal DetBuffer() As Byte)
         '9 - Detector BIU status
-        Dim I, ua As Integer
+        Dim I As Integer
         Dim B As Integer
 
         ' Byte 3 bits 0 to 3 feed misc indicators 0 to 3, and bits 4 to 7 are not shown.
@@ -516,7 +516,7 @@ Partial Module ModuleSiuForms
     ''' </summary>
     Public Sub PaintBIU9Det(ByVal DetBuffer() As Byte)
         '9 - Detector BIU status
-        Dim I, ua As Integer
+        Dim I As Integer
         Dim B As Integer
 
         ' Indicators 15 to 30 are also driven by the call and logic flags in PaintBIU9, so the
@@ -552,7 +552,7 @@ Partial Module ModuleSiuForms
     ''' </summary>
     Public Sub PaintBIU10(ByVal DetBuffer() As Byte)
         '10 - Detector BIU status
-        Dim I, ua As Integer
+        Dim I As Integer
         Dim B As Integer
 
         B = 1

@@ -9,7 +9,6 @@ Partial Module ModuleSiuForms
     ''' bit first. A lamp with its chkBIU10Misc box checked is not changed.
     ''' </summary>
     Sub PaintBIU10Det(ByVal DetBuffer() As Byte)
-        Dim busCount As Integer
         Dim bitCount As Integer
         Dim mask As Integer
 
@@ -45,7 +44,6 @@ Partial Module ModuleSiuForms
     ''' lamps follow CallBiu11 or MMULogicBiu11.
     ''' </summary>
     Sub PaintBIU11(ByVal DetBuffer() As Byte)
-        Dim busCount As Integer
         Dim bitCount As Integer
         Dim mask As Integer
 
@@ -94,7 +92,6 @@ Partial Module ModuleSiuForms
     ''' whichever method ran last.
     ''' </summary>
     Sub PaintBIU11Det(ByVal DetBuffer() As Byte)
-        Dim busCount As Integer
         Dim bitCount As Integer
         Dim mask As Integer
 
@@ -128,7 +125,6 @@ Partial Module ModuleSiuForms
     ''' Same layout as PaintBIU11, but uses the BIU12 lamps and arrays.
     ''' </summary>
     Sub PaintBIU12(ByVal DetBuffer() As Byte)
-        Dim busCount As Integer
         Dim bitCount As Integer
         Dim mask As Integer
 
@@ -173,7 +169,6 @@ Partial Module ModuleSiuForms
     ''' 30.
     ''' </summary>
     Sub PaintBIU12Det(ByVal DetBuffer() As Byte)
-        Dim busCount As Integer
         Dim bitCount As Integer
         Dim mask As Integer
 
