@@ -748,15 +748,15 @@ Module ModuleSiuForms
     Public Sub BIU1InputsToFrame(ByVal Outbuffer As Byte())
         Dim temp As Integer
         Dim bits As Integer = 0
-        Dim WTF As Integer = 1
-        ' Bit n of Outbuffer(3) is set when TfSignalOff(15 + n) is hidden. WTF takes the values 1,
+        Dim BitValue As Integer = 1
+        ' Bit n of Outbuffer(3) is set when TfSignalOff(15 + n) is hidden. BitValue takes the values 1,
         ' 2, 4 … 128 across the passes. For example, if only TfSignalOff(15) and TfSignalOff(17)
         ' are hidden, the byte is 1 + 4 = 5.
         For temp = 0 To 7
             If Module_ControlArray1.TfSignalOff(temp + 15).Visible = False Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         ' bits can be at most 255 here, so And 255 changes nothing. It keeps the value within Byte
@@ -770,55 +770,55 @@ Module ModuleSiuForms
             bits = 1
         End If
 
-        WTF = 2
+        BitValue = 2
         For temp = 0 To 6
             If DirectCast(Module_ControlArray1.shpBIU1Misc(temp), SimpleShape).FillStyle = FillStyle.Solid Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         Outbuffer(4) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         ' shpBIU1Misc(7) to shpBIU1Misc(14) go to bits 0 to 7 of Outbuffer(5), and the next loop
         ' puts shpBIU1Misc(15) to shpBIU1Misc(22) into Outbuffer(6). The 23 misc shapes must stay
         ' in these index ranges.
         For temp = 0 To 7
             If DirectCast(Module_ControlArray1.shpBIU1Misc(temp + 7), SimpleShape).FillStyle = FillStyle.Solid Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         Outbuffer(5) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 7
             If DirectCast(Module_ControlArray1.shpBIU1Misc(temp + 15), SimpleShape).FillStyle = FillStyle.Solid Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         Outbuffer(6) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         ' There are only four opto shapes, so bits 4 to 7 of Outbuffer(7) are always 0.
         For temp = 0 To 3
             If DirectCast(Module_ControlArray1.shpBIU1Opto(temp), SimpleShape).FillStyle = FillStyle.Solid Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         Outbuffer(7) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
 
         ' The override masks are offset from the data bytes. CheckBiu1(3) to CheckBiu1(5) hold
         ' chkTfBiuCh(0) to chkTfBiuCh(22), one bit per checkbox, and CheckBiu1(5) lines up with
@@ -826,33 +826,33 @@ Module ModuleSiuForms
         ' Outbuffer(7), two slots higher.
         For temp = 0 To 7
             If Module_ControlArray1.chkTfBiuCh(temp).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu1(3) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         ' Only seven checkboxes, chkTfBiuCh(8) to chkTfBiuCh(14), are packed here, so bit 7 of
         ' CheckBiu1(4) is always 0.
         For temp = 0 To 6
             If Module_ControlArray1.chkTfBiuCh(temp + 8).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu1(4) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 7
             If Module_ControlArray1.chkTfBiuCh(temp + 15).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu1(5) = bits And 255
@@ -867,48 +867,48 @@ Module ModuleSiuForms
 
         ' This uses the same bit 0 / weight 2 layout as Outbuffer(4): chkBIU1Misc(0) to
         ' chkBIU1Misc(6) land in bits 1 to 7.
-        WTF = 2
+        BitValue = 2
         For temp = 0 To 6
             If Module_ControlArray1.chkBIU1Misc(temp).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu1(6) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 7
             ' chkBIU1Misc(7) to chkBIU1Misc(14) map to bits 0 to 7 of CheckBiu1(7), mirroring
             ' Outbuffer(5).
             If Module_ControlArray1.chkBIU1Misc(temp + 7).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu1(7) = bits And 255
         bits = 0
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 7
             If Module_ControlArray1.chkBIU1Misc(temp + 15).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu1(8) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 3
             ' Only four opto checkboxes, so the upper four bits of CheckBiu1(9) are always 0, as
             ' in Outbuffer(7).
             If Module_ControlArray1.chkBIU1Opto(temp).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu1(9) = bits And 255
@@ -924,12 +924,12 @@ Module ModuleSiuForms
     Public Sub BIU2InputsToFrame(ByVal Outbuffer As Byte())
         Dim temp As Integer
         Dim bits As Integer = 0
-        Dim WTF As Integer = 1
+        Dim BitValue As Integer = 1
         For temp = 0 To 7
             If Module_ControlArray1.TfSignalOff(temp + 39).Visible = False Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         Outbuffer(3) = bits And 255
@@ -941,83 +941,83 @@ Module ModuleSiuForms
             bits = 1
         End If
 
-        WTF = 2
+        BitValue = 2
         For temp = 0 To 6
             If DirectCast(Module_ControlArray1.shpBIU2Misc(temp), SimpleShape).FillStyle = FillStyle.Solid Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         Outbuffer(4) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 7
             If DirectCast(Module_ControlArray1.shpBIU2Misc(temp + 7), SimpleShape).FillStyle = FillStyle.Solid Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         Outbuffer(5) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 7
             If DirectCast(Module_ControlArray1.shpBIU2Misc(temp + 15), SimpleShape).FillStyle = FillStyle.Solid Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         Outbuffer(6) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         ' Four opto shapes only, so bits 4 to 7 of Outbuffer(7) are always 0.
         For temp = 0 To 3
             If DirectCast(Module_ControlArray1.shpBIU2Opto(temp), SimpleShape).FillStyle = FillStyle.Solid Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         Outbuffer(7) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
 
         For temp = 0 To 7
             ' chkTfBiuCh(24) to chkTfBiuCh(31) map to bits 0 to 7 of CheckBiu2(3). The next two
             ' loops cover chkTfBiuCh(32) to chkTfBiuCh(38) and chkTfBiuCh(39) to chkTfBiuCh(46).
             If Module_ControlArray1.chkTfBiuCh(temp + 24).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu2(3) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         ' Seven checkboxes only, so bit 7 of CheckBiu2(4) is always 0.
         For temp = 0 To 6
             If Module_ControlArray1.chkTfBiuCh(temp + 32).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu2(4) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 7
             If Module_ControlArray1.chkTfBiuCh(temp + 39).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu2(5) = bits And 255
@@ -1031,44 +1031,44 @@ Module ModuleSiuForms
 
         ' The misc overrides start at weight 2, because bit 0 of CheckBiu2(6) holds chkTfBiuCh(47)
         ' from just above.
-        WTF = 2
+        BitValue = 2
         For temp = 0 To 6
             If Module_ControlArray1.chkBIU2Misc(temp).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu2(6) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 7
             If Module_ControlArray1.chkBIU2Misc(temp + 7).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu2(7) = bits And 255
         bits = 0
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 7
             If Module_ControlArray1.chkBIU2Misc(temp + 15).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu2(8) = bits And 255
         bits = 0
 
-        WTF = 1
+        BitValue = 1
         For temp = 0 To 3
             If Module_ControlArray1.chkBIU2Opto(temp).Checked = True Then
-                bits += WTF
+                bits += BitValue
             End If
-            WTF = WTF * 2
+            BitValue = BitValue * 2
         Next
 
         CheckBiu2(9) = bits And 255
