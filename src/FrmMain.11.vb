@@ -463,7 +463,6 @@ Partial Public Class FrmMain
     Function RemoveRecentFilename(ByVal FileName As String) As Boolean
         Dim Found As Boolean = False
         Dim sFileName As String
-        Dim index As Integer
 
         If Len(FileName) > 0 Then
             For Each sFileName In RecentProjectFiles
@@ -472,52 +471,8 @@ Partial Public Class FrmMain
                 If InStr(sFileName, FileName, CompareMethod.Text) <> 0 Then Found = True
             Next
 
-            If Found Then
-                RecentProjectFiles.Remove(FileName)
-
-                ' All five recent-file items are hidden first, then one is shown again for each
-                ' remaining entry. This way an item left over from a removed file does not stay
-                ' visible.
-                For index = 0 To 4
-                    RecentToolStripMenuItem(index).Visible = False
-                Next
-
-                ' The menu items and the five settings slots cover indices 0 to 4, so the list is
-                ' expected to hold at most five names.
-                For index = 0 To RecentProjectFiles.Count - 1
-                    RecentToolStripMenuItem(index).Text = RecentProjectFiles(index)
-                    RecentToolStripMenuItem(index).Visible = True
-
-                    Select Case index
-                        Case 0
-                            My.Settings.LastRecent1ToolStripMenuItem = RecentToolStripMenuItem(index).Text
-                        Case 1
-                            My.Settings.LastRecent2ToolStripMenuItem = RecentToolStripMenuItem(index).Text
-                        Case 2
-                            My.Settings.LastRecent3ToolStripMenuItem = RecentToolStripMenuItem(index).Text
-                        Case 3
-                            My.Settings.LastRecent4ToolStripMenuItem = RecentToolStripMenuItem(index).Text
-                        Case 4
-                            My.Settings.LastRecent5ToolStripMenuItem = RecentToolStripMenuItem(index).Text
-                    End Select
-
-                Next
-
-                ' The slot just past the remaining entries held the removed name; it goes back to its
-                ' placeholder.
-                Select Case RecentProjectFiles.Count
-                    Case 0
-                        My.Settings.LastRecent1ToolStripMenuItem = "Recent-1"
-                    Case 1
-                        My.Settings.LastRecent2ToolStripMenuItem = "Recent-2"
-                    Case 2
-                        My.Settings.LastRecent3ToolStripMenuItem = "Recent-3"
-                    Case 3
-                        My.Settings.LastRecent4ToolStripMenuItem = "Recent-4"
-                    Case 4
-                        My.Settings.LastRecent5ToolStripMenuItem = "Recent-5"
-                End Select
-            End If
+            ' RecentFilename drops it, rebuilds the menu and settings, and frees the last slot.
+            If Found Then RecentFilename(FileName, "Remove")
             ' True means a non-empty name was given, whether or not anything matched. False is
             ' returned only when the name is empty or Nothing, since Len of Nothing is 0.
             Return True
