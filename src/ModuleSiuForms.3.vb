@@ -578,8 +578,8 @@ Partial Module ModuleSiuForms
     End Sub
 
     ''' <summary>
-    ''' Paints SIU3 outputs the same way for every cabinet model. Channels 35 to 50 come from bytes
-    ''' 3 and 4, and 51 and 52 from bits 0 and 1 of byte 5. Inbuffer needs at least 11 bytes.
+    ''' Paints SIU3 outputs the same way for every cabinet model. Channels 36 to 51 come from bytes
+    ''' 3 and 4, and 52 and 53 from bits 0 and 1 of byte 5. Inbuffer needs at least 11 bytes.
     ''' </summary>
     Public Sub PaintSIU3OutputBalls(ByVal Inbuffer() As Byte)
         Dim i, j, BitMask As Integer
@@ -613,35 +613,35 @@ Partial Module ModuleSiuForms
         For i = 0 To 1
             BitMask = 1
             For j = 0 To 7
-                If chkSiuCh(i * 8 + j + 35).Checked = True Then
+                If chkSiuCh(i * 8 + j + 36).Checked = True Then
                     ' Nothing
                 Else
                     If (Inbuffer(i + 3) And BitMask) = BitMask Then
-                        SignalOff(i * 8 + j + 35).Visible = False
+                        SignalOff(i * 8 + j + 36).Visible = False
                     Else
-                        SignalOff(i * 8 + j + 35).Visible = True
+                        SignalOff(i * 8 + j + 36).Visible = True
                     End If
                 End If
                 BitMask = BitMask * 2
             Next j
         Next i
         ' Special bits
-        If chkSiuCh(51).Checked = True Then
-            ' Nothing
-        Else
-            If (Inbuffer(5) And 1) = 1 Then
-                SignalOff(51).Visible = False
-            Else
-                SignalOff(51).Visible = True
-            End If
-        End If
         If chkSiuCh(52).Checked = True Then
             ' Nothing
         Else
-            If (Inbuffer(5) And 2) = 2 Then
+            If (Inbuffer(5) And 1) = 1 Then
                 SignalOff(52).Visible = False
             Else
                 SignalOff(52).Visible = True
+            End If
+        End If
+        If chkSiuCh(53).Checked = True Then
+            ' Nothing
+        Else
+            If (Inbuffer(5) And 2) = 2 Then
+                SignalOff(53).Visible = False
+            Else
+                SignalOff(53).Visible = True
             End If
         End If
 
