@@ -736,7 +736,7 @@ Partial Public Class FrmMain
                                                 ' transition buffer is left alone, because its
                                                 ' entries were removed when that block was first
                                                 ' built.
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     ' The array still has the size it was given for the
                                                     ' earlier block, so the count sent then is what
@@ -747,14 +747,12 @@ Partial Public Class FrmMain
                                                     ' status 1 to flag a gap. The new number is still
                                                     ' accepted and a fresh block is built from the
                                                     ' buffer.
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    ' Every address in this command uses the same slot,
-                                                    ' Command54_BlockNumber(0). A poll to one address is
-                                                    ' therefore compared with the block number last seen
-                                                    ' from any address.
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    ' Each address keeps its own block number, in
+                                                    ' Command54_BlockNumber(Max).
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer1.Count
                                                     ' Byte 4 can carry at most 255 entries. When more
@@ -809,14 +807,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_1, J * 3 + 6)
                                                 SendCuResponse(Response54_1)
                                             Case &H3
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_3(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer3.Count
                                                     If N > 255 Then
@@ -848,14 +846,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_3, J * 3 + 6)
                                                 SendCuResponse(Response54_3)
                                             Case &H5
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_5(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer5.Count
                                                     If N > 255 Then
@@ -887,14 +885,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_5, J * 3 + 6)
                                                 SendCuResponse(Response54_5)
                                             Case &H6
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_6(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer6.Count
                                                     If N > 255 Then
@@ -926,14 +924,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_6, J * 3 + 6)
                                                 SendCuResponse(Response54_6)
                                             Case &H7
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_7(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer7.Count
                                                     If N > 255 Then
@@ -965,14 +963,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_7, J * 3 + 6)
                                                 SendCuResponse(Response54_7)
                                             Case &H4
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_4(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer4.Count
                                                     If N > 255 Then
@@ -1004,14 +1002,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_4, J * 3 + 6)
                                                 SendCuResponse(Response54_4)
                                             Case &H9
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_9(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer9.Count
                                                     If N > 255 Then
@@ -1043,14 +1041,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_9, J * 3 + 6)
                                                 SendCuResponse(Response54_9)
                                             Case &HA
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_10(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer10.Count
                                                     If N > 255 Then
@@ -1082,14 +1080,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_10, J * 3 + 6)
                                                 SendCuResponse(Response54_10)
                                             Case &HB
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_11(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer11.Count
                                                     If N > 255 Then
@@ -1121,14 +1119,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_11, J * 3 + 6)
                                                 SendCuResponse(Response54_11)
                                             Case &HC
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_12(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer12.Count
                                                     If N > 255 Then
@@ -1160,14 +1158,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_12, J * 3 + 6)
                                                 SendCuResponse(Response54_12)
                                             Case &HD
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_13(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer13.Count
                                                     If N > 255 Then
@@ -1199,14 +1197,14 @@ Partial Public Class FrmMain
                                                 AddMC(Response54_13, J * 3 + 6)
                                                 SendCuResponse(Response54_13)
                                             Case &H14
-                                                If Command54(3) = Command54_BlockNumber(0) Then
+                                                If Command54(3) = Command54_BlockNumber(Max) Then
                                                     M = &H2
                                                     J = Response54_20(4)
                                                 Else
-                                                    If Command54(3) <> Command54_BlockNumber(0) + 1 Then
+                                                    If Command54(3) <> Command54_BlockNumber(Max) + 1 Then
                                                         M = &H1
                                                     End If
-                                                    Command54_BlockNumber(0) = Command54(3)
+                                                    Command54_BlockNumber(Max) = Command54(3)
 
                                                     N = TransitionBuffer20.Count
                                                     If N > 255 Then

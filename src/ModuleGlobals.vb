@@ -230,8 +230,8 @@ Public Module ModuleGlobals
     Public Command51_1(), Command51_3(), Command51_4(), Command51_5(), Command51_6(), Command51_7() As Byte
     Public Command51_9(), Command51_10(), Command51_11(), Command51_12(), Command51_13(), Command51_20() As Byte
     Public Command54(3) As Byte
-    ''' <summary>Last block number asked for with &amp;H36; one slot shared by all addresses.</summary>
-    Public Command54_BlockNumber(0) As Byte
+    ''' <summary>Last block number asked for with &amp;H36, by address.</summary>
+    Public Command54_BlockNumber(&H14) As Byte
     Public Command55_1(18), Command55_3(18), Command55_4(18), Command55_5(18), Command55_6(18), Command55_7(18) As Byte
     Public Command55_9(18), Command55_10(18), Command55_11(18), Command55_12(18), Command55_13(18), Command55_20(18) As Byte
     ''' <summary>Longest frame the length check accepts: 3 + 255 items of 2 (&amp;H38) or 7 (&amp;H39) bytes.</summary>
