@@ -111,6 +111,26 @@ Public Class CuDirectTests
         ' CMU status request: answered with the CMU status frame; byte 15 reaches the CMU.
         Assert.Equal("0F-83-C3", Head(Poll(p, Frame(&HF, &H43, 16, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 7))))
         Assert.True(WaitFor(Function() CyberCabinet.My.Forms.FrmCMU.LosDarkMapPointer = 7))
+
+        ' Transition block polls (ODR) to output SIU1 and SIU2 in turn: each keeps its own block number.
+        EnableUnit("OutputSIU2ToolStripMenuItem1")
+        Poll(p, Frame(1, &H36, 4, 5)) : Poll(p, Frame(3, &H36, 4, 5)) : Poll(p, Frame(1, &H36, 4, 6))
+        answer = Poll(p, Frame(3, &H36, 4, 6))
+        Assert.Equal("03-83-B6", Head(answer))
+        Assert.Equal(0, CInt(answer(answer(4) * 3 + 5)))   ' status: a new block, not a resend (2)
+    End Sub
+
+    ''' <summary>ITS 6+6 with a third output unit: unit 3's lamps follow unit 2's (18 to 35).</summary>
+    <Fact>
+    Public Sub SixPackUnitsPaintTheirOwnLamps()
+        Dim p = StartCuComm("Pack6_6ToolStripMenuItem_Click")
+        EnableUnit("OutputSIU2ToolStripMenuItem1")
+        EnableUnit("OutputSIU3ToolStripMenuItem1")
+        Handler("BtnClearCuCheckboxes_Click")
+        Assert.Equal("06-83-B7", Head(Poll(p, Frame(6, &H37, 19, 0, 0, 2))))   ' unit 2: lamp 35
+        Assert.Equal("07-83-B7", Head(Poll(p, Frame(7, &H37, 19, 1))))         ' unit 3: lamp 36
+        Assert.True(WaitFor(Function() Not SignalOff(36).Visible))
+        Assert.False(OnUi(Function() SignalOff(35).Visible))
     End Sub
 
     <Fact>
