@@ -219,6 +219,8 @@ Partial Public Class FrmMap
         For Each pnl In pnlCtlList
             If pnl.BackColor = cSelectColor Then
                 If Mid(pnl.Name, 1, pnl.Name.IndexOf("_")) = "pnlSection3" Then
+                    'set block type
+                    pnl.facetype = ModuleGlobals.SignalType.cBall
                     'get first pic index for the pnlSection3 group
                     Dim index As Integer = GetPicIndex(pnl.Tag)
                     'reset pic images
